@@ -1,0 +1,56 @@
+Partial Class Form_dotmatris_8x16
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents bir0 As System.Windows.Forms.Button
+    Friend WithEvents iki0 As System.Windows.Forms.Button
+    Friend WithEvents uc0 As System.Windows.Forms.Button
+    Friend WithEvents dort0 As System.Windows.Forms.Button
+    Friend WithEvents bes0 As System.Windows.Forms.Button
+    Friend WithEvents alti0 As System.Windows.Forms.Button
+    Friend WithEvents yedi0 As System.Windows.Forms.Button
+    Friend WithEvents sekiz0 As System.Windows.Forms.Button
+    Friend WithEvents dokuz0 As System.Windows.Forms.Button
+    Friend WithEvents on0 As System.Windows.Forms.Button
+    Friend WithEvents onbir0 As System.Windows.Forms.Button
+    Friend WithEvents oniki0 As System.Windows.Forms.Button
+    Friend WithEvents onuc0 As System.Windows.Forms.Button
+    Friend WithEvents ondort0 As System.Windows.Forms.Button
+    Friend WithEvents onbes0 As System.Windows.Forms.Button
+    Friend WithEvents onalti0 As System.Windows.Forms.Button
+    Friend WithEvents onalti2 As System.Windows.Forms.Button
+    Friend WithEvents onbes2 As System.Windows.Forms.Button
+    Friend WithEvents ondort2 As System.Windows.Forms.Button
+    Friend WithEvents onuc2 As System.Windows.Forms.Button
+    Friend WithEvents oniki2 As System.Windows.Forms.Button
+    Friend WithEvents onbir2 As System.Windows.Forms.Button
+    Friend WithEvents on2 As System.Windows.Forms.Button
+    Friend WithEvents dokuz2 As System.Windows.Forms.Button
+    Friend WithEvents sekiz2 As System.Windows.Forms.Button
+    Friend WithEvents yedi2 As System.Windows.Forms.Button
+    Friend WithEvents alti2 As System.Windows.Forms.Button
+    Friend WithEvents bes2 As System.Windows.Forms.Button
+    Friend WithEvents dort2 As System.Windows.Forms.Button
+    Friend WithEvents uc2 As System.Windows.Forms.Button
+    Friend WithEvents iki2 As System.Windows.Forms.Button
+    Friend WithEvents bir2 As System.Windows.Forms.Button
+    Friend WithEvents onalti8 As System.Windows.Forms.Button
+    Friend WithEvents onbes8 As System.Windows.Forms.Button
+    Friend WithEvents ondort8 As System.Windows.Forms.Button
+    Friend WithEvents onuc8 As System.Windows.Forms.Button
+    Friend WithEvents oniki8 As System.Windows.Forms.Button
+    Friend WithEvents onbir8 As System.Windows.Forms.Button
+    Friend WithEvents on8 As System.Windows.Forms.Button
+    Friend WithEvents dokuz8 As System.Windows.Forms.Button
+    Friend WithEvents sekiz8 As System.Windows.Forms.Button
+    Friend WithEvents yedi8 As System.Windows.Forms.Button
+    Friend WithEvents alti8 As System.Windows.Forms.Button
+    Friend WithEvents bes8 As System.Windows.Forms.Button
+    Friend WithEvents dort8 As System.Windows.Forms.Button
+    Friend WithEvents uc8 As System.Windows.Forms.Button
+    Friend WithEvents iki8 As System.Windows.Forms.Button
+    Friend WithEvents bir8 As System.Windows.Forms.Button
+    Friend WithEvents onalti4 As System.Windows.Forms.Button
+    Friend WithEvents onbes4 As System.Windows.Forms.Button
+    Friend WithEvents ondort4 As System.Windows.Forms.Button
+    Friend WithEvents onuc4 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form_dotmatris_8x16
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents oniki4 As System.Windows.Forms.Button
+    Friend WithEvents onbir4 As System.Windows.Forms.Button
+    Friend WithEvents on4 As System.Windows.Forms.Button
+    Friend WithEvents dokuz4 As System.Windows.Forms.Button
+    Friend WithEvents sekiz4 As System.Windows.Forms.Button
+    Friend WithEvents yedi4 As System.Windows.Forms.Button
+    Friend WithEvents alti4 As System.Windows.Forms.Button
+    Friend WithEvents bes4 As System.Windows.Forms.Button
+    Friend WithEvents dort4 As System.Windows.Forms.Button
+    Friend WithEvents uc4 As System.Windows.Forms.Button
+    Friend WithEvents iki4 As System.Windows.Forms.Button
+    Friend WithEvents bir4 As System.Windows.Forms.Button
+    Friend WithEvents onalti128 As System.Windows.Forms.Button
+    Friend WithEvents onbes128 As System.Windows.Forms.Button
+    Friend WithEvents ondort128 As System.Windows.Forms.Button
+    Friend WithEvents onuc128 As System.Windows.Forms.Button
+    Friend WithEvents oniki128 As System.Windows.Forms.Button
+    Friend WithEvents onbir128 As System.Windows.Forms.Button
+    Friend WithEvents on128 As System.Windows.Forms.Button
+    Friend WithEvents dokuz128 As System.Windows.Forms.Button
+    Friend WithEvents sekiz128 As System.Windows.Forms.Button
+    Friend WithEvents yedi128 As System.Windows.Forms.Button
+    Friend WithEvents alti128 As System.Windows.Forms.Button
+    Friend WithEvents bes128 As System.Windows.Forms.Button
+    Friend WithEvents dort128 As System.Windows.Forms.Button
+    Friend WithEvents uc128 As System.Windows.Forms.Button
+    Friend WithEvents iki128 As System.Windows.Forms.Button
+    Friend WithEvents bir128 As System.Windows.Forms.Button
+    Friend WithEvents onalti64 As System.Windows.Forms.Button
+    Friend WithEvents onbes64 As System.Windows.Forms.Button
+    Friend WithEvents ondort64 As System.Windows.Forms.Button
+    Friend WithEvents onuc64 As System.Windows.Forms.Button
+    Friend WithEvents oniki64 As System.Windows.Forms.Button
+    Friend WithEvents onbir64 As System.Windows.Forms.Button
+    Friend WithEvents on64 As System.Windows.Forms.Button
+    Friend WithEvents dokuz64 As System.Windows.Forms.Button
+    Friend WithEvents sekiz64 As System.Windows.Forms.Button
+    Friend WithEvents yedi64 As System.Windows.Forms.Button
+    Friend WithEvents alti64 As System.Windows.Forms.Button
+    Friend WithEvents bes64 As System.Windows.Forms.Button
+    Friend WithEvents dort64 As System.Windows.Forms.Button
+    Friend WithEvents uc64 As System.Windows.Forms.Button
+    Friend WithEvents iki64 As System.Windows.Forms.Button
+    Friend WithEvents bir64 As System.Windows.Forms.Button
+    Friend WithEvents onalti32 As System.Windows.Forms.Button
+    Friend WithEvents onbes32 As System.Windows.Forms.Button
+    Friend WithEvents ondort32 As System.Windows.Forms.Button
+    Friend WithEvents onuc32 As System.Windows.Forms.Button
+    Friend WithEvents oniki32 As System.Windows.Forms.Button
+    Friend WithEvents onbir32 As System.Windows.Forms.Button
+    Friend WithEvents on32 As System.Windows.Forms.Button
+    Friend WithEvents dokuz32 As System.Windows.Forms.Button
+End Class

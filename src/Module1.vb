@@ -1,0 +1,217 @@
+''' <summary>
+''' Each sub presses a fixed set of Form1 buttons by calling their Click handlers directly. A preset
+''' is therefore exactly what those handlers do, in the order listed. Those handlers must stay
+''' reachable from this module, so they cannot be Private.
+''' </summary>
+Module Module1
+
+
+    ''' <summary>
+    ''' Sender and e are passed as Nothing, so no handler called here may read them. The calls reach
+    ''' Form1's default instance, and a Form1 created with New is left unchanged. These subs clear
+    ''' nothing themselves, so the result depends on the state before the call.
+    ''' </summary>
+    Sub mkucukc()
+        Form1.Button7_Click(Nothing, Nothing)
+        Form1.Button8_Click(Nothing, Nothing)
+        Form1.Button9_Click(Nothing, Nothing)
+        Form1.Button11_Click(Nothing, Nothing)
+        Form1.Button15_Click(Nothing, Nothing)
+        Form1.Button16_Click(Nothing, Nothing)
+        Form1.Button21_Click(Nothing, Nothing)
+        Form1.Button25_Click(Nothing, Nothing)
+        Form1.Button27_Click(Nothing, Nothing)
+        Form1.Button28_Click(Nothing, Nothing)
+        Form1.Button29_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+    End Sub
+    ''' <summary>
+    ''' Shares Button11, 16, 21, 25, 27, 28, 29 and 33 with mkucukc. Buttons 2, 3, 4, 6 and 10 take
+    ''' the place of 7, 8, 9 and 15.
+    ''' </summary>
+    Sub mbuyukc()
+        Form1.Button2_Click(Nothing, Nothing)
+        Form1.Button3_Click(Nothing, Nothing)
+        Form1.Button4_Click(Nothing, Nothing)
+        Form1.Button6_Click(Nothing, Nothing)
+        Form1.Button10_Click(Nothing, Nothing)
+        Form1.Button11_Click(Nothing, Nothing)
+        Form1.Button16_Click(Nothing, Nothing)
+        Form1.Button21_Click(Nothing, Nothing)
+        Form1.Button25_Click(Nothing, Nothing)
+        Form1.Button27_Click(Nothing, Nothing)
+        Form1.Button28_Click(Nothing, Nothing)
+        Form1.Button29_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+    End Sub
+    Sub mkucukg()
+        Form1.Button2_Click(Nothing, Nothing)
+        Form1.Button3_Click(Nothing, Nothing)
+        Form1.Button4_Click(Nothing, Nothing)
+        Form1.Button12_Click(Nothing, Nothing)
+        Form1.Button13_Click(Nothing, Nothing)
+        Form1.Button14_Click(Nothing, Nothing)
+        Form1.Button16_Click(Nothing, Nothing)
+        Form1.Button20_Click(Nothing, Nothing)
+        Form1.Button22_Click(Nothing, Nothing)
+        Form1.Button23_Click(Nothing, Nothing)
+        Form1.Button24_Click(Nothing, Nothing)
+        Form1.Button25_Click(Nothing, Nothing)
+        Form1.Button30_Click(Nothing, Nothing)
+        Form1.Button32_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+        Form1.Button34_Click(Nothing, Nothing)
+    End Sub
+    ''' <summary>
+    ''' Shares thirteen buttons with mkucukg. It drops 20, 22 and 23 and adds 15, 21, 26 and 35.
+    ''' </summary>
+    Sub mbuyukg()
+        Form1.Button2_Click(Nothing, Nothing)
+        Form1.Button3_Click(Nothing, Nothing)
+        Form1.Button4_Click(Nothing, Nothing)
+        Form1.Button12_Click(Nothing, Nothing)
+        Form1.Button13_Click(Nothing, Nothing)
+        Form1.Button14_Click(Nothing, Nothing)
+        Form1.Button15_Click(Nothing, Nothing)
+        Form1.Button16_Click(Nothing, Nothing)
+        Form1.Button21_Click(Nothing, Nothing)
+        Form1.Button24_Click(Nothing, Nothing)
+        Form1.Button25_Click(Nothing, Nothing)
+        Form1.Button26_Click(Nothing, Nothing)
+        Form1.Button30_Click(Nothing, Nothing)
+        Form1.Button32_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+        Form1.Button34_Click(Nothing, Nothing)
+        Form1.Button35_Click(Nothing, Nothing)
+    End Sub
+    Sub mkucuki()
+        Form1.Button12_Click(Nothing, Nothing)
+        Form1.Button13_Click(Nothing, Nothing)
+        Form1.Button18_Click(Nothing, Nothing)
+        Form1.Button23_Click(Nothing, Nothing)
+        Form1.Button28_Click(Nothing, Nothing)
+        Form1.Button32_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+        Form1.Button34_Click(Nothing, Nothing)
+    End Sub
+    ''' <summary>
+    ''' This is mkucuki plus Button3 and Button14. A change to the common part belongs in both subs.
+    ''' </summary>
+    Sub mbuyuki()
+        Form1.Button3_Click(Nothing, Nothing)
+        Form1.Button12_Click(Nothing, Nothing)
+        Form1.Button13_Click(Nothing, Nothing)
+        Form1.Button14_Click(Nothing, Nothing)
+        Form1.Button18_Click(Nothing, Nothing)
+        Form1.Button23_Click(Nothing, Nothing)
+        Form1.Button28_Click(Nothing, Nothing)
+        Form1.Button32_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+        Form1.Button34_Click(Nothing, Nothing)
+    End Sub
+    Sub mkucuks()
+        Form1.Button7_Click(Nothing, Nothing)
+        Form1.Button8_Click(Nothing, Nothing)
+        Form1.Button9_Click(Nothing, Nothing)
+        Form1.Button10_Click(Nothing, Nothing)
+        Form1.Button11_Click(Nothing, Nothing)
+        Form1.Button17_Click(Nothing, Nothing)
+        Form1.Button18_Click(Nothing, Nothing)
+        Form1.Button19_Click(Nothing, Nothing)
+        Form1.Button25_Click(Nothing, Nothing)
+        Form1.Button26_Click(Nothing, Nothing)
+        Form1.Button27_Click(Nothing, Nothing)
+        Form1.Button28_Click(Nothing, Nothing)
+        Form1.Button29_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+    End Sub
+    ''' <summary>
+    ''' Shares only Button11, 17, 18, 19, 25, 28 and 33 with mkucuks.
+    ''' </summary>
+    Sub mbuyuks()
+        Form1.Button2_Click(Nothing, Nothing)
+        Form1.Button3_Click(Nothing, Nothing)
+        Form1.Button4_Click(Nothing, Nothing)
+        Form1.Button5_Click(Nothing, Nothing)
+        Form1.Button6_Click(Nothing, Nothing)
+        Form1.Button11_Click(Nothing, Nothing)
+        Form1.Button17_Click(Nothing, Nothing)
+        Form1.Button18_Click(Nothing, Nothing)
+        Form1.Button19_Click(Nothing, Nothing)
+        Form1.Button25_Click(Nothing, Nothing)
+        Form1.Button28_Click(Nothing, Nothing)
+        Form1.Button30_Click(Nothing, Nothing)
+        Form1.Button31_Click(Nothing, Nothing)
+        Form1.Button32_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+        Form1.Button34_Click(Nothing, Nothing)
+    End Sub
+    Sub mkucuko()
+        Form1.Button7_Click(Nothing, Nothing)
+        Form1.Button9_Click(Nothing, Nothing)
+        Form1.Button17_Click(Nothing, Nothing)
+        Form1.Button18_Click(Nothing, Nothing)
+        Form1.Button19_Click(Nothing, Nothing)
+        Form1.Button21_Click(Nothing, Nothing)
+        Form1.Button25_Click(Nothing, Nothing)
+        Form1.Button26_Click(Nothing, Nothing)
+        Form1.Button30_Click(Nothing, Nothing)
+        Form1.Button32_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+        Form1.Button34_Click(Nothing, Nothing)
+    End Sub
+    ''' <summary>
+    ''' Shares only Button21, 25, 26, 30, 32, 33 and 34 with mkucuko.
+    ''' </summary>
+    Sub mbuyuko()
+        Form1.Button2_Click(Nothing, Nothing)
+        Form1.Button4_Click(Nothing, Nothing)
+        Form1.Button12_Click(Nothing, Nothing)
+        Form1.Button13_Click(Nothing, Nothing)
+        Form1.Button14_Click(Nothing, Nothing)
+        Form1.Button16_Click(Nothing, Nothing)
+        Form1.Button20_Click(Nothing, Nothing)
+        Form1.Button21_Click(Nothing, Nothing)
+        Form1.Button25_Click(Nothing, Nothing)
+        Form1.Button26_Click(Nothing, Nothing)
+        Form1.Button30_Click(Nothing, Nothing)
+        Form1.Button32_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+        Form1.Button34_Click(Nothing, Nothing)
+    End Sub
+    ''' <summary>
+    ''' Eight presses, all between Button2 and Button18.
+    ''' </summary>
+    Sub mderecem()
+        Form1.Button2_Click(Nothing, Nothing)
+        Form1.Button3_Click(Nothing, Nothing)
+        Form1.Button6_Click(Nothing, Nothing)
+        Form1.Button9_Click(Nothing, Nothing)
+        Form1.Button11_Click(Nothing, Nothing)
+        Form1.Button14_Click(Nothing, Nothing)
+        Form1.Button17_Click(Nothing, Nothing)
+        Form1.Button18_Click(Nothing, Nothing)
+    End Sub
+
+
+    ''' <summary>
+    ''' Button35 is pressed only here and in mbuyukg.
+    ''' </summary>
+    Sub martieksi()
+        Form1.Button3_Click(Nothing, Nothing)
+        Form1.Button8_Click(Nothing, Nothing)
+        Form1.Button11_Click(Nothing, Nothing)
+        Form1.Button12_Click(Nothing, Nothing)
+        Form1.Button13_Click(Nothing, Nothing)
+        Form1.Button14_Click(Nothing, Nothing)
+        Form1.Button15_Click(Nothing, Nothing)
+        Form1.Button18_Click(Nothing, Nothing)
+        Form1.Button23_Click(Nothing, Nothing)
+        Form1.Button31_Click(Nothing, Nothing)
+        Form1.Button32_Click(Nothing, Nothing)
+        Form1.Button33_Click(Nothing, Nothing)
+        Form1.Button34_Click(Nothing, Nothing)
+        Form1.Button35_Click(Nothing, Nothing)
+    End Sub
+
+End Module
