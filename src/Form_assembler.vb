@@ -65,6 +65,6 @@ Public Class Form_assembler
     End Sub
 
     Private Sub Form_assembler_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        bak()
+        Module_assembler.bak()
     End Sub
 End Class

@@ -7,7 +7,7 @@ Public Class Form_ccs_code
 
     Private Sub Form_ccs_code_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Radio_dec.Checked = True
-        bak()
+        Module_ccs_code.bak()
     End Sub
 
     Sub radio_bak()

@@ -31,7 +31,7 @@ Public Class Formmikropbc
         yazi = "const character: array[0..7] of byte = (" & Form1.mikropbcdesimal & ");" & vbCrLf & vbCrLf &
         "procedure CustomChar(pos_row, pos_char: Byte);" & vbCrLf &
         "var i: Byte;" & vbCrLf &
-        "begin()" & vbCrLf &
+        "begin" & vbCrLf &
         "  LCD_Cmd(" & karakter_hafizasi & ");" & vbCrLf &
         "  for i := 0 to 7 do LCD_Chr_Cp(character[i]);" & vbCrLf &
         "  LCD_Cmd(LCD_RETURN_HOME);" & vbCrLf &
