@@ -70,6 +70,13 @@ Partial Class Form1
         Me.MikroCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CCSCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AssemblerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AraclarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DotMatrix8x8ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DotMatrix8x16ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GlcdKarakterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GlcdKodToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.YardimToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HakkindaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -605,7 +612,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KodToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KodToolStripMenuItem, Me.AraclarToolStripMenuItem, Me.YardimToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -643,6 +650,43 @@ Partial Class Form1
         '
         Me.AssemblerToolStripMenuItem.Name = "AssemblerToolStripMenuItem"
         Me.AssemblerToolStripMenuItem.Text = "Assembler"
+        '
+        'AraclarToolStripMenuItem
+        '
+        Me.AraclarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DotMatrix8x8ToolStripMenuItem, Me.DotMatrix8x16ToolStripMenuItem, Me.GlcdKarakterToolStripMenuItem, Me.GlcdKodToolStripMenuItem})
+        Me.AraclarToolStripMenuItem.Name = "AraclarToolStripMenuItem"
+        Me.AraclarToolStripMenuItem.Text = "Araçlar"
+        '
+        'DotMatrix8x8ToolStripMenuItem
+        '
+        Me.DotMatrix8x8ToolStripMenuItem.Name = "DotMatrix8x8ToolStripMenuItem"
+        Me.DotMatrix8x8ToolStripMenuItem.Text = "8x8 DotMatrix KarakterMatik"
+        '
+        'DotMatrix8x16ToolStripMenuItem
+        '
+        Me.DotMatrix8x16ToolStripMenuItem.Name = "DotMatrix8x16ToolStripMenuItem"
+        Me.DotMatrix8x16ToolStripMenuItem.Text = "8x16 DotMatrix KarakterMatik"
+        '
+        'GlcdKarakterToolStripMenuItem
+        '
+        Me.GlcdKarakterToolStripMenuItem.Name = "GlcdKarakterToolStripMenuItem"
+        Me.GlcdKarakterToolStripMenuItem.Text = "GLCD 5x7 KarakterMatik"
+        '
+        'GlcdKodToolStripMenuItem
+        '
+        Me.GlcdKodToolStripMenuItem.Name = "GlcdKodToolStripMenuItem"
+        Me.GlcdKodToolStripMenuItem.Text = "CCS C GLCD Kod Üreteci"
+        '
+        'YardimToolStripMenuItem
+        '
+        Me.YardimToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HakkindaToolStripMenuItem})
+        Me.YardimToolStripMenuItem.Name = "YardimToolStripMenuItem"
+        Me.YardimToolStripMenuItem.Text = "Yardım"
+        '
+        'HakkindaToolStripMenuItem
+        '
+        Me.HakkindaToolStripMenuItem.Name = "HakkindaToolStripMenuItem"
+        Me.HakkindaToolStripMenuItem.Text = "LCD KarakterMatik Hakkında"
         '
         'Form1
         '
@@ -752,4 +796,11 @@ Partial Class Form1
     Friend WithEvents MikroCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CCSCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AssemblerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AraclarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DotMatrix8x8ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DotMatrix8x16ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GlcdKarakterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GlcdKodToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YardimToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HakkindaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -96,6 +96,26 @@ Public Class Form1
         pencereac(Form_assembler)
     End Sub
 
+    Private Sub DotMatrix8x8ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DotMatrix8x8ToolStripMenuItem.Click
+        pencereac(Form_dot_matrix)
+    End Sub
+
+    Private Sub DotMatrix8x16ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DotMatrix8x16ToolStripMenuItem.Click
+        pencereac(Form_dotmatris_8x16)
+    End Sub
+
+    Private Sub GlcdKarakterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlcdKarakterToolStripMenuItem.Click
+        pencereac(Form_glcd_karakter)
+    End Sub
+
+    Private Sub GlcdKodToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlcdKodToolStripMenuItem.Click
+        pencereac(Form_ccsc_glcd_code_gen)
+    End Sub
+
+    Private Sub HakkindaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HakkindaToolStripMenuItem.Click
+        Form_hakkinda.Show()
+    End Sub
+
     Public Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         nokta(Button1, 0, 0)
     End Sub
