@@ -63,6 +63,8 @@ Partial Class Form1
         Me.Button39 = New System.Windows.Forms.Button()
         Me.Button40 = New System.Windows.Forms.Button()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.Button_temizle = New System.Windows.Forms.Button()
+        Me.Button_tersle = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.KodToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MikroPascalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -75,6 +77,7 @@ Partial Class Form1
         Me.DotMatrix8x16ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GlcdKarakterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GlcdKodToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.YediSegmentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.YardimToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HakkindaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
@@ -610,6 +613,24 @@ Partial Class Form1
         Me.PictureBox2.TabIndex = 41
         Me.PictureBox2.TabStop = False
         '
+        'Button_temizle
+        '
+        Me.Button_temizle.Location = New System.Drawing.Point(12, 209)
+        Me.Button_temizle.Name = "Button_temizle"
+        Me.Button_temizle.Size = New System.Drawing.Size(104, 23)
+        Me.Button_temizle.TabIndex = 42
+        Me.Button_temizle.Text = "Temizle"
+        Me.Button_temizle.UseVisualStyleBackColor = True
+        '
+        'Button_tersle
+        '
+        Me.Button_tersle.Location = New System.Drawing.Point(12, 238)
+        Me.Button_tersle.Name = "Button_tersle"
+        Me.Button_tersle.Size = New System.Drawing.Size(104, 23)
+        Me.Button_tersle.TabIndex = 43
+        Me.Button_tersle.Text = "Tersle"
+        Me.Button_tersle.UseVisualStyleBackColor = True
+        '
         'MenuStrip1
         '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KodToolStripMenuItem, Me.AraclarToolStripMenuItem, Me.YardimToolStripMenuItem})
@@ -653,7 +674,7 @@ Partial Class Form1
         '
         'AraclarToolStripMenuItem
         '
-        Me.AraclarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DotMatrix8x8ToolStripMenuItem, Me.DotMatrix8x16ToolStripMenuItem, Me.GlcdKarakterToolStripMenuItem, Me.GlcdKodToolStripMenuItem})
+        Me.AraclarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DotMatrix8x8ToolStripMenuItem, Me.DotMatrix8x16ToolStripMenuItem, Me.GlcdKarakterToolStripMenuItem, Me.GlcdKodToolStripMenuItem, Me.YediSegmentToolStripMenuItem})
         Me.AraclarToolStripMenuItem.Name = "AraclarToolStripMenuItem"
         Me.AraclarToolStripMenuItem.Text = "Araçlar"
         '
@@ -677,6 +698,11 @@ Partial Class Form1
         Me.GlcdKodToolStripMenuItem.Name = "GlcdKodToolStripMenuItem"
         Me.GlcdKodToolStripMenuItem.Text = "CCS C GLCD Kod Üreteci"
         '
+        'YediSegmentToolStripMenuItem
+        '
+        Me.YediSegmentToolStripMenuItem.Name = "YediSegmentToolStripMenuItem"
+        Me.YediSegmentToolStripMenuItem.Text = "7 Segment KarakterMatik"
+        '
         'YardimToolStripMenuItem
         '
         Me.YardimToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HakkindaToolStripMenuItem})
@@ -692,7 +718,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(284, 215)
+        Me.ClientSize = New System.Drawing.Size(284, 270)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button3)
@@ -734,6 +760,8 @@ Partial Class Form1
         Me.Controls.Add(Me.Button39)
         Me.Controls.Add(Me.Button40)
         Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.Button_temizle)
+        Me.Controls.Add(Me.Button_tersle)
         Me.Controls.Add(Me.MenuStrip1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MainMenuStrip = Me.MenuStrip1
@@ -789,6 +817,8 @@ Partial Class Form1
     Friend WithEvents Button39 As System.Windows.Forms.Button
     Friend WithEvents Button40 As System.Windows.Forms.Button
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button_temizle As System.Windows.Forms.Button
+    Friend WithEvents Button_tersle As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents KodToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MikroPascalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -801,6 +831,7 @@ Partial Class Form1
     Friend WithEvents DotMatrix8x16ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GlcdKarakterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GlcdKodToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YediSegmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YardimToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HakkindaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -112,8 +112,25 @@ Public Class Form1
         pencereac(Form_ccsc_glcd_code_gen)
     End Sub
 
+    Private Sub YediSegmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YediSegmentToolStripMenuItem.Click
+        pencereac(Form2)
+    End Sub
+
     Private Sub HakkindaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HakkindaToolStripMenuItem.Click
         Form_hakkinda.Show()
+    End Sub
+
+    Public Sub Button_temizle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_temizle.Click
+        temizlik()
+        For i As Integer = 0 To 7
+            satirlar(i) = 0
+        Next
+        kodlariyaz()
+        DrawPicture(PictureBox2.CreateGraphics)
+    End Sub
+
+    Private Sub Button_tersle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_tersle.Click
+        renkleritersle()
     End Sub
 
     Public Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

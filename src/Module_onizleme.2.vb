@@ -183,9 +183,9 @@ Module temizleModule
         Form1.Button40.BackColor = Color.FromArgb(140, 189, 90)
 
         Dim b As New SolidBrush(Color.FromArgb(140, 189, 90))
-        ' Fills a 15 by 21 box starting at (5, 5), so x 5 to 19 and y 5 to 25 of the buffer.
+        ' Fills a 15 by 24 box starting at (5, 5), so x 5 to 19 and y 5 to 28 of the buffer.
         ' Anything drawn outside that box is not cleared.
-        Module_onizleme.m_BufferGraphics.FillRectangle(b, 5, 5, 15, 21)
+        Module_onizleme.m_BufferGraphics.FillRectangle(b, 5, 5, 15, 24)
     End Sub
 End Module
 
