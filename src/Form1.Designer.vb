@@ -72,6 +72,19 @@ Partial Class Form1
         Me.MikroCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CCSCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AssemblerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KarakterlerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KucukcToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuyukcToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KucukgToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuyukgToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KucukiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuyukiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KucuksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuyuksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KucukoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuyukoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DereceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ArtiEksiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AraclarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DotMatrix8x8ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DotMatrix8x16ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -633,11 +646,11 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KodToolStripMenuItem, Me.AraclarToolStripMenuItem, Me.YardimToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KodToolStripMenuItem, Me.KarakterlerToolStripMenuItem, Me.AraclarToolStripMenuItem, Me.YardimToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
-        Me.MenuStrip1.Size = New System.Drawing.Size(284, 24)
+        Me.MenuStrip1.Size = New System.Drawing.Size(330, 24)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
@@ -671,6 +684,72 @@ Partial Class Form1
         '
         Me.AssemblerToolStripMenuItem.Name = "AssemblerToolStripMenuItem"
         Me.AssemblerToolStripMenuItem.Text = "Assembler"
+        '
+        'KarakterlerToolStripMenuItem
+        '
+        Me.KarakterlerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KucukcToolStripMenuItem, Me.BuyukcToolStripMenuItem, Me.KucukgToolStripMenuItem, Me.BuyukgToolStripMenuItem, Me.KucukiToolStripMenuItem, Me.BuyukiToolStripMenuItem, Me.KucuksToolStripMenuItem, Me.BuyuksToolStripMenuItem, Me.KucukoToolStripMenuItem, Me.BuyukoToolStripMenuItem, Me.DereceToolStripMenuItem, Me.ArtiEksiToolStripMenuItem})
+        Me.KarakterlerToolStripMenuItem.Name = "KarakterlerToolStripMenuItem"
+        Me.KarakterlerToolStripMenuItem.Text = "Karakterler"
+        '
+        'KucukcToolStripMenuItem
+        '
+        Me.KucukcToolStripMenuItem.Name = "KucukcToolStripMenuItem"
+        Me.KucukcToolStripMenuItem.Text = "ç"
+        '
+        'BuyukcToolStripMenuItem
+        '
+        Me.BuyukcToolStripMenuItem.Name = "BuyukcToolStripMenuItem"
+        Me.BuyukcToolStripMenuItem.Text = "Ç"
+        '
+        'KucukgToolStripMenuItem
+        '
+        Me.KucukgToolStripMenuItem.Name = "KucukgToolStripMenuItem"
+        Me.KucukgToolStripMenuItem.Text = "ğ"
+        '
+        'BuyukgToolStripMenuItem
+        '
+        Me.BuyukgToolStripMenuItem.Name = "BuyukgToolStripMenuItem"
+        Me.BuyukgToolStripMenuItem.Text = "Ğ"
+        '
+        'KucukiToolStripMenuItem
+        '
+        Me.KucukiToolStripMenuItem.Name = "KucukiToolStripMenuItem"
+        Me.KucukiToolStripMenuItem.Text = "ı"
+        '
+        'BuyukiToolStripMenuItem
+        '
+        Me.BuyukiToolStripMenuItem.Name = "BuyukiToolStripMenuItem"
+        Me.BuyukiToolStripMenuItem.Text = "İ"
+        '
+        'KucuksToolStripMenuItem
+        '
+        Me.KucuksToolStripMenuItem.Name = "KucuksToolStripMenuItem"
+        Me.KucuksToolStripMenuItem.Text = "ş"
+        '
+        'BuyuksToolStripMenuItem
+        '
+        Me.BuyuksToolStripMenuItem.Name = "BuyuksToolStripMenuItem"
+        Me.BuyuksToolStripMenuItem.Text = "Ş"
+        '
+        'KucukoToolStripMenuItem
+        '
+        Me.KucukoToolStripMenuItem.Name = "KucukoToolStripMenuItem"
+        Me.KucukoToolStripMenuItem.Text = "ö"
+        '
+        'BuyukoToolStripMenuItem
+        '
+        Me.BuyukoToolStripMenuItem.Name = "BuyukoToolStripMenuItem"
+        Me.BuyukoToolStripMenuItem.Text = "Ö"
+        '
+        'DereceToolStripMenuItem
+        '
+        Me.DereceToolStripMenuItem.Name = "DereceToolStripMenuItem"
+        Me.DereceToolStripMenuItem.Text = "°"
+        '
+        'ArtiEksiToolStripMenuItem
+        '
+        Me.ArtiEksiToolStripMenuItem.Name = "ArtiEksiToolStripMenuItem"
+        Me.ArtiEksiToolStripMenuItem.Text = "±"
         '
         'AraclarToolStripMenuItem
         '
@@ -718,7 +797,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(284, 270)
+        Me.ClientSize = New System.Drawing.Size(330, 270)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button3)
@@ -826,6 +905,19 @@ Partial Class Form1
     Friend WithEvents MikroCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CCSCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AssemblerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KarakterlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KucukcToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuyukcToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KucukgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuyukgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KucukiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuyukiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KucuksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuyuksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KucukoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuyukoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DereceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArtiEksiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AraclarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DotMatrix8x8ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DotMatrix8x16ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

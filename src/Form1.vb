@@ -133,6 +133,54 @@ Public Class Form1
         renkleritersle()
     End Sub
 
+    Private Sub KucukcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KucukcToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mkucukc()
+    End Sub
+
+    Private Sub BuyukcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuyukcToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mbuyukc()
+    End Sub
+
+    Private Sub KucukgToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KucukgToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mkucukg()
+    End Sub
+
+    Private Sub BuyukgToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuyukgToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mbuyukg()
+    End Sub
+
+    Private Sub KucukiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KucukiToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mkucuki()
+    End Sub
+
+    Private Sub BuyukiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuyukiToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mbuyuki()
+    End Sub
+
+    Private Sub KucuksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KucuksToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mkucuks()
+    End Sub
+
+    Private Sub BuyuksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuyuksToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mbuyuks()
+    End Sub
+
+    Private Sub KucukoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KucukoToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mkucuko()
+    End Sub
+
+    Private Sub BuyukoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuyukoToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mbuyuko()
+    End Sub
+
+    Private Sub DereceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DereceToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : mderecem()
+    End Sub
+
+    Private Sub ArtiEksiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArtiEksiToolStripMenuItem.Click
+        Button_temizle_Click(Nothing, Nothing) : martieksi()
+    End Sub
+
     Public Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         nokta(Button1, 0, 0)
     End Sub
