@@ -70,6 +70,7 @@ Partial Class Form1
         Me.MikroPascalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MikroBasicToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MikroCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PicBasicToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CCSCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AssemblerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KarakterlerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -656,7 +657,7 @@ Partial Class Form1
         '
         'KodToolStripMenuItem
         '
-        Me.KodToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MikroPascalToolStripMenuItem, Me.MikroBasicToolStripMenuItem, Me.MikroCToolStripMenuItem, Me.CCSCToolStripMenuItem, Me.AssemblerToolStripMenuItem})
+        Me.KodToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MikroPascalToolStripMenuItem, Me.MikroBasicToolStripMenuItem, Me.MikroCToolStripMenuItem, Me.PicBasicToolStripMenuItem, Me.CCSCToolStripMenuItem, Me.AssemblerToolStripMenuItem})
         Me.KodToolStripMenuItem.Name = "KodToolStripMenuItem"
         Me.KodToolStripMenuItem.Text = "Kod Üret"
         '
@@ -674,6 +675,11 @@ Partial Class Form1
         '
         Me.MikroCToolStripMenuItem.Name = "MikroCToolStripMenuItem"
         Me.MikroCToolStripMenuItem.Text = "MikroC"
+        '
+        'PicBasicToolStripMenuItem
+        '
+        Me.PicBasicToolStripMenuItem.Name = "PicBasicToolStripMenuItem"
+        Me.PicBasicToolStripMenuItem.Text = "PicBasic"
         '
         'CCSCToolStripMenuItem
         '
@@ -903,6 +909,7 @@ Partial Class Form1
     Friend WithEvents MikroPascalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MikroBasicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MikroCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PicBasicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CCSCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AssemblerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KarakterlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

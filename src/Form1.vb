@@ -88,6 +88,10 @@ Public Class Form1
         mikropbchangisi = 3 : pencereac(Formmikropbc)
     End Sub
 
+    Private Sub PicBasicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBasicToolStripMenuItem.Click
+        pencereac(forumpicbasic)
+    End Sub
+
     Private Sub CCSCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CCSCToolStripMenuItem.Click
         pencereac(Form_ccs_code)
     End Sub

@@ -74,4 +74,23 @@ Public Class Form1Tests
                      k.Close()
                  End Sub)
     End Sub
+
+    <Fact>
+    Sub PicBasic_penceresi_hafiza_ve_komutla_iki_satiri_yazar()
+        Calistir(Sub()
+                     Dim f = AnaPencere()
+                     Tikla(f, 6, 12, 18)
+                     f.PicBasicToolStripMenuItem.PerformClick()
+                     Dim p = MyProject.Forms.forumpicbasic
+                     Assert.Equal("LCDOUT $FE,$40,$0,$10,$8,$4,$0,$0,$0,$0", p.TextBox1.Text)
+                     Assert.Equal("LCDOUT $FE,$40,0,16,8,4,0,0,0,0", p.TextBox3.Text)
+                     Assert.Equal("0", p.Label3.Text)
+                     p.ComboBox1.SelectedIndex = 3
+                     p.ComboBox2.SelectedIndex = 1
+                     Assert.Equal("Print $FE,$58,$0,$10,$8,$4,$0,$0,$0,$0", p.TextBox1.Text)
+                     Assert.Equal("Print $FE,$58,0,16,8,4,0,0,0,0", p.TextBox3.Text)
+                     Assert.Equal("3", p.Label3.Text)
+                     p.Close()
+                 End Sub)
+    End Sub
 End Class
