@@ -72,6 +72,7 @@ Partial Class Form1
         Me.MikroCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PicBasicToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CCSCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CCSCFlexLcdToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AssemblerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KarakterlerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KucukcToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -657,7 +658,7 @@ Partial Class Form1
         '
         'KodToolStripMenuItem
         '
-        Me.KodToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MikroPascalToolStripMenuItem, Me.MikroBasicToolStripMenuItem, Me.MikroCToolStripMenuItem, Me.PicBasicToolStripMenuItem, Me.CCSCToolStripMenuItem, Me.AssemblerToolStripMenuItem})
+        Me.KodToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MikroPascalToolStripMenuItem, Me.MikroBasicToolStripMenuItem, Me.MikroCToolStripMenuItem, Me.PicBasicToolStripMenuItem, Me.CCSCToolStripMenuItem, Me.CCSCFlexLcdToolStripMenuItem, Me.AssemblerToolStripMenuItem})
         Me.KodToolStripMenuItem.Name = "KodToolStripMenuItem"
         Me.KodToolStripMenuItem.Text = "Kod Üret"
         '
@@ -685,6 +686,11 @@ Partial Class Form1
         '
         Me.CCSCToolStripMenuItem.Name = "CCSCToolStripMenuItem"
         Me.CCSCToolStripMenuItem.Text = "CCS C"
+        '
+        'CCSCFlexLcdToolStripMenuItem
+        '
+        Me.CCSCFlexLcdToolStripMenuItem.Name = "CCSCFlexLcdToolStripMenuItem"
+        Me.CCSCFlexLcdToolStripMenuItem.Text = "CCS C Flex LCD Sürücüsü"
         '
         'AssemblerToolStripMenuItem
         '
@@ -911,6 +917,7 @@ Partial Class Form1
     Friend WithEvents MikroCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PicBasicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CCSCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CCSCFlexLcdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AssemblerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KarakterlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KucukcToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -96,6 +96,10 @@ Public Class Form1
         pencereac(Form_ccs_code)
     End Sub
 
+    Private Sub CCSCFlexLcdToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CCSCFlexLcdToolStripMenuItem.Click
+        pencereac(Formccscflexlcd)
+    End Sub
+
     Private Sub AssemblerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AssemblerToolStripMenuItem.Click
         pencereac(Form_assembler)
     End Sub

@@ -50,7 +50,7 @@ Module Module_flex_lcd_dialog
             If Formccscflexlcd.SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 If Not (Formccscflexlcd.SaveFileDialog1.FileName = "") Then
                     FileOpen(1, Formccscflexlcd.SaveFileDialog1.FileName, OpenMode.Output)
-                    PrintLine(1, My.Resources.Resource1.flex_lcd_2x16)
+                    PrintLine(1, My.Resources.Resource1.lcd_ornek_2x16)
                     FileClose(1)
                 End If
             End If

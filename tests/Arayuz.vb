@@ -55,4 +55,24 @@ Module Arayuz
             CType(f.Controls("Button" & n), Button).PerformClick()
         Next
     End Sub
+
+    ''' <summary>
+    ''' Answers the next modal dialog (a message box or a file dialog) that the program opens: a
+    ''' timer on this thread keeps firing inside the dialog's own loop, hands the dialog to cevap
+    ''' and stops.
+    ''' </summary>
+    Sub DiyalogaCevap(ByVal cevap As Action(Of Form))
+        Dim zamanlayici As New Timer With {.Interval = 100}
+        AddHandler zamanlayici.Tick, Sub()
+                                         For Each f As Form In Application.OpenForms
+                                             If f.Modal AndAlso f.GetType().Assembly IsNot GetType(Form1).Assembly Then
+                                                 zamanlayici.Stop()
+                                                 zamanlayici.Dispose()
+                                                 cevap(f)
+                                                 Exit For
+                                             End If
+                                         Next
+                                     End Sub
+        zamanlayici.Start()
+    End Sub
 End Module
