@@ -92,6 +92,7 @@ Partial Class Form1
         Me.DotMatrix8x16ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GlcdKarakterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GlcdKodToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SayiCeviriciToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.YediSegmentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.YardimToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HakkindaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -765,7 +766,7 @@ Partial Class Form1
         '
         'AraclarToolStripMenuItem
         '
-        Me.AraclarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DotMatrix8x8ToolStripMenuItem, Me.DotMatrix8x16ToolStripMenuItem, Me.GlcdKarakterToolStripMenuItem, Me.GlcdKodToolStripMenuItem, Me.YediSegmentToolStripMenuItem})
+        Me.AraclarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DotMatrix8x8ToolStripMenuItem, Me.DotMatrix8x16ToolStripMenuItem, Me.GlcdKarakterToolStripMenuItem, Me.GlcdKodToolStripMenuItem, Me.SayiCeviriciToolStripMenuItem, Me.YediSegmentToolStripMenuItem})
         Me.AraclarToolStripMenuItem.Name = "AraclarToolStripMenuItem"
         Me.AraclarToolStripMenuItem.Text = "Araçlar"
         '
@@ -788,6 +789,11 @@ Partial Class Form1
         '
         Me.GlcdKodToolStripMenuItem.Name = "GlcdKodToolStripMenuItem"
         Me.GlcdKodToolStripMenuItem.Text = "CCS C GLCD Kod Üreteci"
+        '
+        'SayiCeviriciToolStripMenuItem
+        '
+        Me.SayiCeviriciToolStripMenuItem.Name = "SayiCeviriciToolStripMenuItem"
+        Me.SayiCeviriciToolStripMenuItem.Text = "Sayı Tabanı Çevirici"
         '
         'YediSegmentToolStripMenuItem
         '
@@ -937,6 +943,7 @@ Partial Class Form1
     Friend WithEvents DotMatrix8x16ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GlcdKarakterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GlcdKodToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SayiCeviriciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YediSegmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YardimToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HakkindaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

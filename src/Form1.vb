@@ -120,6 +120,10 @@ Public Class Form1
         pencereac(Form_ccsc_glcd_code_gen)
     End Sub
 
+    Private Sub SayiCeviriciToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SayiCeviriciToolStripMenuItem.Click
+        pencereac(Form_bodh_ceviri)
+    End Sub
+
     Private Sub YediSegmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YediSegmentToolStripMenuItem.Click
         pencereac(Form2)
     End Sub

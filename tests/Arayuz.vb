@@ -65,7 +65,7 @@ Module Arayuz
         Dim zamanlayici As New Timer With {.Interval = 100}
         AddHandler zamanlayici.Tick, Sub()
                                          For Each f As Form In Application.OpenForms
-                                             If f.Modal AndAlso f.GetType().Assembly IsNot GetType(Form1).Assembly Then
+                                             If f.Modal Then
                                                  zamanlayici.Stop()
                                                  zamanlayici.Dispose()
                                                  cevap(f)
