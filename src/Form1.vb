@@ -132,7 +132,7 @@ Public Class Form1
         Form_hakkinda.Show()
     End Sub
 
-    Public Sub Button_temizle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_temizle.Click
+    Private Sub Button_temizle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_temizle.Click
         temizlik()
         For i As Integer = 0 To 7
             satirlar(i) = 0
