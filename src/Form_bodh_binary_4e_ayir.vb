@@ -62,8 +62,8 @@ Public Class Form_bodh_binary_4e_ayir
         Next
 
         TextBox1.Text = gecici
-        ' Keeps all but the last character, so "1010 1010 " becomes "1010 1010".
-        TextBox1.Select(0, TextBox1.TextLength - 1)
+        ' Keeps all but a trailing space, so "1010 1010 " becomes "1010 1010" and "1010 1" stays.
+        TextBox1.Select(0, RTrim(gecici).Length)
         TextBox1.Text = TextBox1.SelectedText
 
     End Sub
@@ -88,7 +88,7 @@ Public Class Form_bodh_binary_4e_ayir
         Next
 
         TextBox1.Text = gecici
-        TextBox1.Select(0, TextBox1.TextLength - 1)
+        TextBox1.Select(0, RTrim(gecici).Length)
         TextBox1.Text = TextBox1.SelectedText
 
     End Sub
@@ -111,7 +111,7 @@ Public Class Form_bodh_binary_4e_ayir
         Next
 
         TextBox1.Text = gecici
-        TextBox1.Select(0, TextBox1.TextLength - 1)
+        TextBox1.Select(0, RTrim(gecici).Length)
         TextBox1.Text = TextBox1.SelectedText
 
     End Sub
@@ -121,10 +121,9 @@ Public Class Form_bodh_binary_4e_ayir
     End Sub
 
     Private Sub Button_kopyala_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_kopyala.Click
-        ' Clipboard.SetText throws for an empty string, so with no digits this click fails after
-        ' the clipboard is already cleared.
+        ' Clipboard.SetText throws for an empty string, so with no digits only the clear runs.
         Clipboard.Clear()
-        Clipboard.SetText(TextBox1.Text)
+        If TextBox1.TextLength > 0 Then Clipboard.SetText(TextBox1.Text)
     End Sub
 
     Private Sub Button_kopyala_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_kopyala.MouseHover

@@ -345,7 +345,7 @@ Partial Class Form_ccsc_glcd_code_gen
         '
         Me.TextBox_line_x1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.TextBox_line_x1.Location = New System.Drawing.Point(35, 18)
-        Me.TextBox_line_x1.MaxLength = 2
+        Me.TextBox_line_x1.MaxLength = 3
         Me.TextBox_line_x1.Name = "TextBox_line_x1"
         Me.TextBox_line_x1.Size = New System.Drawing.Size(48, 22)
         Me.TextBox_line_x1.TabIndex = 16

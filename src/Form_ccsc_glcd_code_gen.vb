@@ -137,7 +137,7 @@ Public Class Form_ccsc_glcd_code_gen
 
     Private Sub Button_kodlar_tmzle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_kodlar_tmzle.Click
         ' Only a Yes answer clears the list. Closing the box or answering No leaves it unchanged.
-        If MsgBox("Temizlemek istediğinizden emin misiniz..?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Uyarı..!") = MsgBoxResult.Yes Then
+        If MsgBox("Temizlemek istediğinizden emin misiniz..?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Uyarı..!") = MsgBoxResult.Yes Then
             TextBox_kodlar.Text = ""
         End If
     End Sub

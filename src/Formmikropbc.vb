@@ -65,9 +65,9 @@ Public Class Formmikropbc
         TextBox1.Text = yazi
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Clipboard errors are skipped, and the message still appears.
+        ' Clipboard errors are skipped, and the message appears only when the copy worked.
         On Error Resume Next
-        Clipboard.Clear() : Clipboard.SetText(TextBox1.Text) : MsgBox("Kopyalandı.")
+        Clipboard.Clear() : Clipboard.SetText(TextBox1.Text) : If Err.Number = 0 Then MsgBox("Kopyalandı.")
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged

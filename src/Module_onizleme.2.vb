@@ -93,7 +93,7 @@ Module sayi7sModule
         Form2.Button1_Click(Nothing, Nothing)
         Form2.Button2_Click(Nothing, Nothing)
         Form2.Button3_Click(Nothing, Nothing)
-        Form2.Button4_Click(Nothing, Nothing)
+        Form2.Button6_Click(Nothing, Nothing)
         Form2.Button5_Click(Nothing, Nothing)
         Form2.Button7_Click(Nothing, Nothing)
     End Sub
@@ -125,7 +125,6 @@ Module sayi7sModule
 
     Sub e_harfi()
         Form2.Button1_Click(Nothing, Nothing)
-        Form2.Button2_Click(Nothing, Nothing)
         Form2.Button4_Click(Nothing, Nothing)
         Form2.Button5_Click(Nothing, Nothing)
         Form2.Button6_Click(Nothing, Nothing)
@@ -186,6 +185,7 @@ Module temizleModule
         ' Fills a 15 by 24 box starting at (5, 5), so x 5 to 19 and y 5 to 28 of the buffer.
         ' Anything drawn outside that box is not cleared.
         Module_onizleme.m_BufferGraphics.FillRectangle(b, 5, 5, 15, 24)
+        b.Dispose()
     End Sub
 End Module
 

@@ -15,6 +15,7 @@ Module Module_onizleme
 
         ResimBoyutlari = New Bitmap(Form1.PictureBox2.Size.Width, Form1.PictureBox2.Size.Height)
 
+        If (Not m_BufferGraphics Is Nothing) Then m_BufferGraphics.Dispose()
         m_BufferGraphics = Graphics.FromImage(ResimBoyutlari)
 
         m_BufferGraphics.Clear(Form1.PictureBox2.BackColor)
@@ -23,6 +24,7 @@ Module Module_onizleme
 
             ' Must run before the reference is replaced below, or the old image is lost.
             m_BufferGraphics.DrawImage(m_BufferBitmap, 0, 0)
+            m_BufferBitmap.Dispose()
 
         End If
 
@@ -48,6 +50,7 @@ Module Module_onizleme
 
         ResimBoyutlari = New Bitmap(Form_glcd_karakter.PictureBox2.Size.Width, Form_glcd_karakter.PictureBox2.Size.Height)
 
+        If (Not m_BufferGraphics2 Is Nothing) Then m_BufferGraphics2.Dispose()
         m_BufferGraphics2 = Graphics.FromImage(ResimBoyutlari)
 
         m_BufferGraphics2.Clear(Form_glcd_karakter.PictureBox2.BackColor)
@@ -55,6 +58,7 @@ Module Module_onizleme
         If (Not m_BufferBitmap2 Is Nothing) Then
 
             m_BufferGraphics2.DrawImage(m_BufferBitmap2, 0, 0)
+            m_BufferBitmap2.Dispose()
 
         End If
 

@@ -51,6 +51,7 @@ Module Moduleglcdtemizle
         ' This is the same rectangle as in karart, x 5 to 19 and y 5 to 25, so fill and clear
         ' cover exactly the same area. SaveSnapshot2 must have run first.
         m_BufferGraphics2.FillRectangle(tt, 5, 5, 15, 21)
+        tt.Dispose()
 
     End Sub
 

@@ -53,7 +53,9 @@ Public Class Form1DuzenTests
                      s.Button_7.PerformClick()
                      Assert.Equal("7", s.TextBox_dec.Text)
                      s.Button_e.PerformClick()
-                     Assert.Equal("0x7B", s.TextBox_hex.Text)
+                     Assert.Equal("0x79", s.TextBox_hex.Text)
+                     s.Button_a.PerformClick()
+                     Assert.Equal("0x77", s.TextBox_hex.Text)
                      s.Close()
                  End Sub)
     End Sub

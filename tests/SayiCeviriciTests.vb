@@ -69,23 +69,35 @@ Public Class SayiCeviriciTests
     End Sub
 
     <Fact>
-    Sub Binary_sayisi_dortlu_ve_sekizli_gruplara_ayrilir()
+    Sub Binary_sayisi_gruplara_ayrilir_tek_son_hane_kalir_bos_grup_kopyalanir()
         Calistir(Sub()
-                     Dim c = Cevirici("16")
+                     Dim c = Cevirici("32")
                      c.RadioButton_hex.Checked = True
                      c.TextBox_hexadecimal.Text = "AAF0"
                      c.Button_Convert.PerformClick()
-                     Dim dortlu As String = Nothing, sekizli As String = Nothing
-                     DiyalogaCevap(Sub(d)
-                                       Dim a = CType(d, Form_bodh_binary_4e_ayir)
-                                       dortlu = a.TextBox1.Text
-                                       a.RadioButton2.Checked = True
-                                       sekizli = a.TextBox1.Text
-                                       a.Button1.PerformClick()
-                                   End Sub)
-                     c.BinaryToolStripMenuItem.PerformClick()
-                     Assert.Equal("1010 1010 1111 0000", dortlu)
-                     Assert.Equal("10101010 11110000", sekizli)
+                     Dim gruplar As New List(Of String)
+                     Dim hata As Exception = Nothing
+                     For Each giris In {c.TextBox_binary.Text, "10101010111100001", ""}
+                         c.TextBox_binary.Text = giris
+                         DiyalogaCevap(Sub(d)
+                                           Dim a = CType(d, Form_bodh_binary_4e_ayir)
+                                           gruplar.Add(a.TextBox1.Text)
+                                           a.RadioButton2.Checked = True
+                                           gruplar.Add(a.TextBox1.Text)
+                                           a.RadioButton3.Checked = True
+                                           gruplar.Add(a.TextBox1.Text)
+                                           Try
+                                               a.Button_kopyala.PerformClick()
+                                           Catch ex As Exception
+                                               hata = ex
+                                           End Try
+                                           a.Button1.PerformClick()
+                                       End Sub)
+                         c.BinaryToolStripMenuItem.PerformClick()
+                     Next
+                     Assert.Equal({"0000 0000 0000 0000 1010 1010 1111 0000", "00000000 00000000 10101010 11110000", "0000000000000000 1010101011110000",
+                                   "1010 1010 1111 0000 1", "10101010 11110000 1", "1010101011110000 1", "", "", ""}, gruplar)
+                     Assert.Null(hata)
                      c.Close()
                  End Sub)
     End Sub
