@@ -12,7 +12,7 @@ Public Class Form_bodh_binary_4e_ayir
     ''' Unchecking first makes the later Checked = True a real change, so CheckedChanged fires and
     ''' dortluk_ayir fills the box when the dialog opens.
     ''' </summary>
-    Private Sub Form_bodh_bin4e_bol_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Form_bodh_binary_4e_ayir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'Teker teker seçili değil hale dönüştürmek yerine programatik olarak toplu nesneleri seçili değil hale dönüştürelim bu yarayış bir biçimde.
         'Sadece 1 tanesini seçili değil hale getirelim yoksa bunlar aynı gruba aittir ve "Aşama" daki durumların hepsini etkilerler. 
         RadioButton1.Checked = False 'Güvenlik için şartsız olarak seçili değil hale getiriyoruz.
@@ -41,9 +41,8 @@ Public Class Form_bodh_binary_4e_ayir
     End Sub
     Sub dortluk_ayir()
         'Rakamları 4'l olark böl.
-        Dim gecici, gecic2 As String
+        Dim gecici As String
         gecici = ""
-        gecic2 = ""
         Dim ayrac As String = " " 'Space sızıntılarını engellemesi açısından bir değişkende saklıyoruz.
         Dim karsilastir As Integer = Form_bodh_ceviri.TextBox_binary.TextLength - 1 'text uzunluğu adresleme için 1 eksiğini bulmalıyız.
         ' Steps from 0 to length-1 by 4 and appends a space after each group, so "10101010" gives
@@ -70,9 +69,8 @@ Public Class Form_bodh_binary_4e_ayir
 
     Sub sekizlik_ayir()
         '8'lik böl.
-        Dim gecici, gecic2 As String
+        Dim gecici As String
         gecici = ""
-        gecic2 = ""
         Dim ayrac As String = " " 'Space sızıntılarını engellemesi açısından bir değişkende saklıyoruz.
         Dim karsilastir As Integer = Form_bodh_ceviri.TextBox_binary.TextLength - 1 'text uzunluğu adresleme için 1 eksiğini bulmalıyız.
         ' Same scheme with 8-digit groups: 32 digits give four groups and three spaces after the
@@ -95,9 +93,8 @@ Public Class Form_bodh_binary_4e_ayir
 
     Sub onaltilik_ayir()
         '16'lik böl.
-        Dim gecici, gecic2 As String
+        Dim gecici As String
         gecici = ""
-        gecic2 = ""
         Dim ayrac As String = " " 'Space sızıntılarını engellemesi açısından bir değişkende saklıyoruz.
         Dim karsilastir As Integer = Form_bodh_ceviri.TextBox_binary.TextLength - 1 'text uzunluğu adresleme için 1 eksiğini bulmalıyız.
         For i = 0 To karsilastir Step 16

@@ -61,15 +61,15 @@ Public Class Form_bodh_ceviri
     End Sub
 
     Private Sub TextBox_binary_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_binary.KeyPress
-        ' Later checks override this one, so backspace (8) and Enter (13) pass even though they
+        ' Later checks override this one, so backspace and Enter pass even though they
         ' are not '0' or '1'.
         If Asc(e.KeyChar) <> 48 And Asc(e.KeyChar) <> 49 Then
             e.Handled = True
         End If
-        If Asc(e.KeyChar) = 8 Then
+        If Asc(e.KeyChar) = Keys.Back Then
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = False
             ' Button_Convert_Click never reads sender or e, so passing Nothing is fine.
             Button_Convert_Click(Nothing, Nothing)
@@ -77,11 +77,11 @@ Public Class Form_bodh_ceviri
     End Sub
 
     Private Sub TextBox_decimal_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_decimal.KeyPress
-        If Asc(e.KeyChar) = 8 Then
+        If Asc(e.KeyChar) = Keys.Back Then
             e.Handled = False
             Exit Sub
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = False
             Button_Convert_Click(Nothing, Nothing)
             Exit Sub
@@ -98,10 +98,10 @@ Public Class Form_bodh_ceviri
         And Asc(e.KeyChar) <> 54 And Asc(e.KeyChar) <> 55 Then
             e.Handled = True
         End If
-        If Asc(e.KeyChar) = 8 Then
+        If Asc(e.KeyChar) = Keys.Back Then
             e.Handled = False
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = False
             Button_Convert_Click(Nothing, Nothing)
         End If
@@ -110,11 +110,11 @@ Public Class Form_bodh_ceviri
     Private Sub TextBox_hexadecimal_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_hexadecimal.KeyPress
         ' Lowercase letters pass here, and the box's upper-casing stores them as capitals. Digits
         ' pass through the 48–57 check below.
-        If e.KeyChar = "A" Or e.KeyChar = "B" Or e.KeyChar = "C" Or e.KeyChar = "D" Or e.KeyChar = "E" Or e.KeyChar = "F" Or e.KeyChar = "a" Or e.KeyChar = "b" Or e.KeyChar = "c" Or e.KeyChar = "d" Or e.KeyChar = "e" Or e.KeyChar = "f" Or Asc(e.KeyChar) = 8 Then
+        If e.KeyChar = "A" Or e.KeyChar = "B" Or e.KeyChar = "C" Or e.KeyChar = "D" Or e.KeyChar = "E" Or e.KeyChar = "F" Or e.KeyChar = "a" Or e.KeyChar = "b" Or e.KeyChar = "c" Or e.KeyChar = "d" Or e.KeyChar = "e" Or e.KeyChar = "f" Or Asc(e.KeyChar) = Keys.Back Then
             e.Handled = False
             Exit Sub
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = False
             Button_Convert_Click(Nothing, Nothing)
             Exit Sub
@@ -212,7 +212,7 @@ Public Class Form_bodh_ceviri
         Me.Dispose()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_bodh_ceviri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Checking bin first sets the read-only states. Checking 8 bit then sets limits and zero
         ' texts, so the convert call below fills every box from "00000000".
         RadioButton_bin.Checked = True
@@ -221,33 +221,32 @@ Public Class Form_bodh_ceviri
     End Sub
 
     Private Sub RadioButton_bin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_bin.CheckedChanged
-        ' Only the source box is editable. The integers convert to Boolean, where 0 means False
-        ' and 1 means True.
-        TextBox_binary.ReadOnly = 0
-        TextBox_octal.ReadOnly = 1
-        TextBox_decimal.ReadOnly = 1
-        TextBox_hexadecimal.ReadOnly = 1
+        ' Only the source box is editable.
+        TextBox_binary.ReadOnly = False
+        TextBox_octal.ReadOnly = True
+        TextBox_decimal.ReadOnly = True
+        TextBox_hexadecimal.ReadOnly = True
     End Sub
 
     Private Sub RadioButton_oct_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_oct.CheckedChanged
-        TextBox_binary.ReadOnly = 1
-        TextBox_octal.ReadOnly = 0
-        TextBox_decimal.ReadOnly = 1
-        TextBox_hexadecimal.ReadOnly = 1
+        TextBox_binary.ReadOnly = True
+        TextBox_octal.ReadOnly = False
+        TextBox_decimal.ReadOnly = True
+        TextBox_hexadecimal.ReadOnly = True
     End Sub
 
     Private Sub RadioButton_dec_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_dec.CheckedChanged
-        TextBox_binary.ReadOnly = 1
-        TextBox_octal.ReadOnly = 1
-        TextBox_decimal.ReadOnly = 0
-        TextBox_hexadecimal.ReadOnly = 1
+        TextBox_binary.ReadOnly = True
+        TextBox_octal.ReadOnly = True
+        TextBox_decimal.ReadOnly = False
+        TextBox_hexadecimal.ReadOnly = True
     End Sub
 
     Private Sub RadioButton_hex_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_hex.CheckedChanged
-        TextBox_binary.ReadOnly = 1
-        TextBox_octal.ReadOnly = 1
-        TextBox_decimal.ReadOnly = 1
-        TextBox_hexadecimal.ReadOnly = 0
+        TextBox_binary.ReadOnly = True
+        TextBox_octal.ReadOnly = True
+        TextBox_decimal.ReadOnly = True
+        TextBox_hexadecimal.ReadOnly = False
     End Sub
 
     ''' <summary>

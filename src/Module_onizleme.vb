@@ -11,12 +11,12 @@ Module Module_onizleme
     ''' </summary>
     Friend Sub SaveSnapshot()
 
-        Dim ResimBoyutlari As Bitmap
+        Dim YeniResim As Bitmap
 
-        ResimBoyutlari = New Bitmap(Form1.PictureBox2.Size.Width, Form1.PictureBox2.Size.Height)
+        YeniResim = New Bitmap(Form1.PictureBox2.Size.Width, Form1.PictureBox2.Size.Height)
 
         If (Not m_BufferGraphics Is Nothing) Then m_BufferGraphics.Dispose()
-        m_BufferGraphics = Graphics.FromImage(ResimBoyutlari)
+        m_BufferGraphics = Graphics.FromImage(YeniResim)
 
         m_BufferGraphics.Clear(Form1.PictureBox2.BackColor)
 
@@ -28,7 +28,7 @@ Module Module_onizleme
 
         End If
 
-        m_BufferBitmap = ResimBoyutlari
+        m_BufferBitmap = YeniResim
 
     End Sub
     Friend Sub DrawPicture(ByVal gr As Graphics)
@@ -46,12 +46,12 @@ Module Module_onizleme
     ''' </summary>
     Friend Sub SaveSnapshot2()
 
-        Dim ResimBoyutlari As Bitmap
+        Dim YeniResim As Bitmap
 
-        ResimBoyutlari = New Bitmap(Form_glcd_karakter.PictureBox2.Size.Width, Form_glcd_karakter.PictureBox2.Size.Height)
+        YeniResim = New Bitmap(Form_glcd_karakter.PictureBox2.Size.Width, Form_glcd_karakter.PictureBox2.Size.Height)
 
         If (Not m_BufferGraphics2 Is Nothing) Then m_BufferGraphics2.Dispose()
-        m_BufferGraphics2 = Graphics.FromImage(ResimBoyutlari)
+        m_BufferGraphics2 = Graphics.FromImage(YeniResim)
 
         m_BufferGraphics2.Clear(Form_glcd_karakter.PictureBox2.BackColor)
 
@@ -62,7 +62,7 @@ Module Module_onizleme
 
         End If
 
-        m_BufferBitmap2 = ResimBoyutlari
+        m_BufferBitmap2 = YeniResim
     End Sub
     Friend Sub DrawPicture2(ByVal gr As Graphics)
 
