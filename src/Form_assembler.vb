@@ -54,9 +54,8 @@ Public Class Form_assembler
         ' The label is always the literal "fonts:", not TextBox_tanimlama's text. Since every list
         ' entry starts with a line break, the label ends up alone on the first line. For example,
         ' after adding "a" and "b" this copies "fonts:", then "a", then "b", each on its own line.
-        Dim temp_text As String = "fonts:" + Text_son.Text
         Clipboard.Clear()
-        Clipboard.SetText(temp_text)
+        Clipboard.SetText("fonts:" + Text_son.Text)
     End Sub
 
     Private Sub Form_assembler_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

@@ -71,7 +71,7 @@ Public Class Form_ccsc_glcd_code_gen
         TextBox_pixel_x.Text = ""
         TextBox_pixel_y.Text = ""
         ' Resets the color to the designer default of 1.
-        NumericUpDown_pixel_color.Value = New Decimal(1)
+        NumericUpDown_pixel_color.Value = 1
     End Sub
 
     Private Sub Button_line_tmzle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_line_tmzle.Click
@@ -79,7 +79,7 @@ Public Class Form_ccsc_glcd_code_gen
         TextBox_line_x2.Text = ""
         TextBox_line_y1.Text = ""
         TextBox_line_y2.Text = ""
-        NumericUpDown_line_color.Value = New Decimal(1)
+        NumericUpDown_line_color.Value = 1
     End Sub
 
     Private Sub Button_rect_tmzle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_rect_tmzle.Click
@@ -88,8 +88,8 @@ Public Class Form_ccsc_glcd_code_gen
         TextBox_rect_y1.Text = ""
         TextBox_rect_y2.Text = ""
         ' Fill returns to 0 and color to 1, matching the designer defaults.
-        NumericUpDown_rect_fill.Value = New Decimal(0)
-        NumericUpDown_rect_color.Value = New Decimal(1)
+        NumericUpDown_rect_fill.Value = 0
+        NumericUpDown_rect_color.Value = 1
     End Sub
 
     Private Sub Button_bar_tmzle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_bar_tmzle.Click
@@ -99,17 +99,17 @@ Public Class Form_ccsc_glcd_code_gen
         TextBox_bar_y2.Text = ""
         ' Width cannot go below 1 because the control's Minimum is 1. A reset value of 0 would
         ' throw.
-        NumericUpDown_bar_width.Value = New Decimal(1)
-        NumericUpDown_bar_color.Value = New Decimal(1)
+        NumericUpDown_bar_width.Value = 1
+        NumericUpDown_bar_color.Value = 1
     End Sub
 
     Private Sub Button_circle_tmzle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_circle_tmzle.Click
         TextBox_circle_x.Text = ""
         TextBox_circle_y.Text = ""
         ' Radius also has Minimum 1, so 1 is the lowest valid reset value.
-        NumericUpDown_circle_radius.Value = New Decimal(1)
-        NumericUpDown_circle_fill.Value = New Decimal(0)
-        NumericUpDown_circle_color.Value = New Decimal(1)
+        NumericUpDown_circle_radius.Value = 1
+        NumericUpDown_circle_fill.Value = 0
+        NumericUpDown_circle_color.Value = 1
     End Sub
 
     Private Sub Button_text57_tmzle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_text57_tmzle.Click
@@ -117,8 +117,8 @@ Public Class Form_ccsc_glcd_code_gen
         TextBox_text57_y.Text = ""
         TextBox_text57_text.Text = ""
         ' Size has a range of 1 to 3, so the reset must stay inside it.
-        NumericUpDown_text57_size.Value = New Decimal(1)
-        NumericUpDown_text57_color.Value = New Decimal(1)
+        NumericUpDown_text57_size.Value = 1
+        NumericUpDown_text57_color.Value = 1
     End Sub
 #End Region
 

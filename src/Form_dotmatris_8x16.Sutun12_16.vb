@@ -542,7 +542,7 @@ Partial Public Class Form_dotmatris_8x16
     Private Sub BilgiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BilgiToolStripMenuItem.Click
         ' The message says these codes are for dot-matrix displays whose columns are common
         ' cathode. It tells the user that common-anode displays need the codes shown after
-        ' clicking "Hepsini Tersle". Chr(34) puts double quotes around that button name.
-        MsgBox("Buradaki kodlar sütunları Ortak Katotlu olan DotMatrix displayler içindir. " + vbCrLf + "Ortak Anotlu display için gerekli kodları " + Chr(34) + "Hepsini Tersle" + Chr(34) + " butonuna tıklayarak görebilirsiniz.", MsgBoxStyle.Information, Me.Text)
+        ' clicking "Hepsini Tersle", in double quotes.
+        MsgBox("Buradaki kodlar sütunları Ortak Katotlu olan DotMatrix displayler içindir. " + vbCrLf + "Ortak Anotlu display için gerekli kodları " + ControlChars.Quote + "Hepsini Tersle" + ControlChars.Quote + " butonuna tıklayarak görebilirsiniz.", MsgBoxStyle.Information, Me.Text)
     End Sub
 End Class

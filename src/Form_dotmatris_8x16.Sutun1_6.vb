@@ -17,11 +17,9 @@ Partial Public Class Form_dotmatris_8x16
             ' The image is switched in the same branch as the flag. That way, what the user sees
             ' always matches the state the next click will read.
             bir64.BackgroundImage = My.Resources.dotaktif10
-            ' 64.0 is a Double literal, so the sum is computed as a Double and CInt brings it back
-            ' to Integer. With whole-number operands the result is exact and no rounding occurs.
             ' Adding here acts like setting a single bit only because the No flag shows the weight
             ' is not already in the total.
-            sutun1 = CInt(sutun1 + 64.0)
+            sutun1 = sutun1 + 64
         Else
             ' The off branch undoes the on branch step for step: flag back to No, inactive image,
             ' weight removed. Keep all three steps together, since skipping one leaves the flag,
@@ -31,7 +29,7 @@ Partial Public Class Form_dotmatris_8x16
             ' Subtracting acts like clearing the bit only while the weight is present, which the
             ' Yes flag guarantees. Example: with bir64 and bir128 both on, sutun1 holds 64 + 128 =
             ' 192. Turning bir64 off leaves 128.
-            sutun1 = CInt(sutun1 - 64.0)
+            sutun1 = sutun1 - 64
         End If
         ' yaz runs after either branch, so the refreshed output reflects the total just changed.
         ' Calling it before the arithmetic would show the previous value.
@@ -45,11 +43,11 @@ Partial Public Class Form_dotmatris_8x16
         If bir128.RightToLeft = Windows.Forms.RightToLeft.No Then
             bir128.RightToLeft = Windows.Forms.RightToLeft.Yes
             bir128.BackgroundImage = My.Resources.dotaktif10
-            sutun1 = CInt(sutun1 + 128.0)
+            sutun1 = sutun1 + 128
         Else
             bir128.RightToLeft = Windows.Forms.RightToLeft.No
             bir128.BackgroundImage = My.Resources.dotpasif10
-            sutun1 = CInt(sutun1 - 128.0)
+            sutun1 = sutun1 - 128
         End If
         yaz()
     End Sub
@@ -65,11 +63,11 @@ Partial Public Class Form_dotmatris_8x16
             iki0.BackgroundImage = My.Resources.dotaktif10
             ' Example: turning on iki0, iki4 and iki128 gives sutun2 = 1 + 4 + 128 = 133. Turning
             ' iki4 off again gives 129.
-            sutun2 = CInt(sutun2 + 1.0)
+            sutun2 = sutun2 + 1
         Else
             iki0.RightToLeft = Windows.Forms.RightToLeft.No
             iki0.BackgroundImage = My.Resources.dotpasif10
-            sutun2 = CInt(sutun2 - 1.0)
+            sutun2 = sutun2 - 1
         End If
         ' sender is not read, so this method always acts on iki0 and sutun2, whichever control
         ' raised the event.
@@ -79,11 +77,11 @@ Partial Public Class Form_dotmatris_8x16
         If iki2.RightToLeft = Windows.Forms.RightToLeft.No Then
             iki2.RightToLeft = Windows.Forms.RightToLeft.Yes
             iki2.BackgroundImage = My.Resources.dotaktif10
-            sutun2 = CInt(sutun2 + 2.0)
+            sutun2 = sutun2 + 2
         Else
             iki2.RightToLeft = Windows.Forms.RightToLeft.No
             iki2.BackgroundImage = My.Resources.dotpasif10
-            sutun2 = CInt(sutun2 - 2.0)
+            sutun2 = sutun2 - 2
         End If
         yaz()
     End Sub
@@ -91,11 +89,11 @@ Partial Public Class Form_dotmatris_8x16
         If iki4.RightToLeft = Windows.Forms.RightToLeft.No Then
             iki4.RightToLeft = Windows.Forms.RightToLeft.Yes
             iki4.BackgroundImage = My.Resources.dotaktif10
-            sutun2 = CInt(sutun2 + 4.0)
+            sutun2 = sutun2 + 4
         Else
             iki4.RightToLeft = Windows.Forms.RightToLeft.No
             iki4.BackgroundImage = My.Resources.dotpasif10
-            sutun2 = CInt(sutun2 - 4.0)
+            sutun2 = sutun2 - 4
         End If
         yaz()
     End Sub
@@ -103,11 +101,11 @@ Partial Public Class Form_dotmatris_8x16
         If iki8.RightToLeft = Windows.Forms.RightToLeft.No Then
             iki8.RightToLeft = Windows.Forms.RightToLeft.Yes
             iki8.BackgroundImage = My.Resources.dotaktif10
-            sutun2 = CInt(sutun2 + 8.0)
+            sutun2 = sutun2 + 8
         Else
             iki8.RightToLeft = Windows.Forms.RightToLeft.No
             iki8.BackgroundImage = My.Resources.dotpasif10
-            sutun2 = CInt(sutun2 - 8.0)
+            sutun2 = sutun2 - 8
         End If
         yaz()
     End Sub
@@ -115,11 +113,11 @@ Partial Public Class Form_dotmatris_8x16
         If iki16.RightToLeft = Windows.Forms.RightToLeft.No Then
             iki16.RightToLeft = Windows.Forms.RightToLeft.Yes
             iki16.BackgroundImage = My.Resources.dotaktif10
-            sutun2 = CInt(sutun2 + 16.0)
+            sutun2 = sutun2 + 16
         Else
             iki16.RightToLeft = Windows.Forms.RightToLeft.No
             iki16.BackgroundImage = My.Resources.dotpasif10
-            sutun2 = CInt(sutun2 - 16.0)
+            sutun2 = sutun2 - 16
         End If
         yaz()
     End Sub
@@ -127,11 +125,11 @@ Partial Public Class Form_dotmatris_8x16
         If iki32.RightToLeft = Windows.Forms.RightToLeft.No Then
             iki32.RightToLeft = Windows.Forms.RightToLeft.Yes
             iki32.BackgroundImage = My.Resources.dotaktif10
-            sutun2 = CInt(sutun2 + 32.0)
+            sutun2 = sutun2 + 32
         Else
             iki32.RightToLeft = Windows.Forms.RightToLeft.No
             iki32.BackgroundImage = My.Resources.dotpasif10
-            sutun2 = CInt(sutun2 - 32.0)
+            sutun2 = sutun2 - 32
         End If
         yaz()
     End Sub
@@ -139,11 +137,11 @@ Partial Public Class Form_dotmatris_8x16
         If iki64.RightToLeft = Windows.Forms.RightToLeft.No Then
             iki64.RightToLeft = Windows.Forms.RightToLeft.Yes
             iki64.BackgroundImage = My.Resources.dotaktif10
-            sutun2 = CInt(sutun2 + 64.0)
+            sutun2 = sutun2 + 64
         Else
             iki64.RightToLeft = Windows.Forms.RightToLeft.No
             iki64.BackgroundImage = My.Resources.dotpasif10
-            sutun2 = CInt(sutun2 - 64.0)
+            sutun2 = sutun2 - 64
         End If
         yaz()
     End Sub
@@ -151,11 +149,11 @@ Partial Public Class Form_dotmatris_8x16
         If iki128.RightToLeft = Windows.Forms.RightToLeft.No Then
             iki128.RightToLeft = Windows.Forms.RightToLeft.Yes
             iki128.BackgroundImage = My.Resources.dotaktif10
-            sutun2 = CInt(sutun2 + 128.0)
+            sutun2 = sutun2 + 128
         Else
             iki128.RightToLeft = Windows.Forms.RightToLeft.No
             iki128.BackgroundImage = My.Resources.dotpasif10
-            sutun2 = CInt(sutun2 - 128.0)
+            sutun2 = sutun2 - 128
         End If
         yaz()
     End Sub
@@ -168,11 +166,11 @@ Partial Public Class Form_dotmatris_8x16
             uc0.BackgroundImage = My.Resources.dotaktif10
             ' Example: turning on uc2, uc8 and uc32 gives sutun3 = 2 + 8 + 32 = 42. The order of
             ' the clicks does not matter, because each weight is added only once per on state.
-            sutun3 = CInt(sutun3 + 1.0)
+            sutun3 = sutun3 + 1
         Else
             uc0.RightToLeft = Windows.Forms.RightToLeft.No
             uc0.BackgroundImage = My.Resources.dotpasif10
-            sutun3 = CInt(sutun3 - 1.0)
+            sutun3 = sutun3 - 1
         End If
         yaz()
     End Sub
@@ -180,11 +178,11 @@ Partial Public Class Form_dotmatris_8x16
         If uc2.RightToLeft = Windows.Forms.RightToLeft.No Then
             uc2.RightToLeft = Windows.Forms.RightToLeft.Yes
             uc2.BackgroundImage = My.Resources.dotaktif10
-            sutun3 = CInt(sutun3 + 2.0)
+            sutun3 = sutun3 + 2
         Else
             uc2.RightToLeft = Windows.Forms.RightToLeft.No
             uc2.BackgroundImage = My.Resources.dotpasif10
-            sutun3 = CInt(sutun3 - 2.0)
+            sutun3 = sutun3 - 2
         End If
         yaz()
     End Sub
@@ -192,11 +190,11 @@ Partial Public Class Form_dotmatris_8x16
         If uc4.RightToLeft = Windows.Forms.RightToLeft.No Then
             uc4.RightToLeft = Windows.Forms.RightToLeft.Yes
             uc4.BackgroundImage = My.Resources.dotaktif10
-            sutun3 = CInt(sutun3 + 4.0)
+            sutun3 = sutun3 + 4
         Else
             uc4.RightToLeft = Windows.Forms.RightToLeft.No
             uc4.BackgroundImage = My.Resources.dotpasif10
-            sutun3 = CInt(sutun3 - 4.0)
+            sutun3 = sutun3 - 4
         End If
         yaz()
     End Sub
@@ -204,11 +202,11 @@ Partial Public Class Form_dotmatris_8x16
         If uc8.RightToLeft = Windows.Forms.RightToLeft.No Then
             uc8.RightToLeft = Windows.Forms.RightToLeft.Yes
             uc8.BackgroundImage = My.Resources.dotaktif10
-            sutun3 = CInt(sutun3 + 8.0)
+            sutun3 = sutun3 + 8
         Else
             uc8.RightToLeft = Windows.Forms.RightToLeft.No
             uc8.BackgroundImage = My.Resources.dotpasif10
-            sutun3 = CInt(sutun3 - 8.0)
+            sutun3 = sutun3 - 8
         End If
         yaz()
     End Sub
@@ -216,11 +214,11 @@ Partial Public Class Form_dotmatris_8x16
         If uc16.RightToLeft = Windows.Forms.RightToLeft.No Then
             uc16.RightToLeft = Windows.Forms.RightToLeft.Yes
             uc16.BackgroundImage = My.Resources.dotaktif10
-            sutun3 = CInt(sutun3 + 16.0)
+            sutun3 = sutun3 + 16
         Else
             uc16.RightToLeft = Windows.Forms.RightToLeft.No
             uc16.BackgroundImage = My.Resources.dotpasif10
-            sutun3 = CInt(sutun3 - 16.0)
+            sutun3 = sutun3 - 16
         End If
         yaz()
     End Sub
@@ -228,11 +226,11 @@ Partial Public Class Form_dotmatris_8x16
         If uc32.RightToLeft = Windows.Forms.RightToLeft.No Then
             uc32.RightToLeft = Windows.Forms.RightToLeft.Yes
             uc32.BackgroundImage = My.Resources.dotaktif10
-            sutun3 = CInt(sutun3 + 32.0)
+            sutun3 = sutun3 + 32
         Else
             uc32.RightToLeft = Windows.Forms.RightToLeft.No
             uc32.BackgroundImage = My.Resources.dotpasif10
-            sutun3 = CInt(sutun3 - 32.0)
+            sutun3 = sutun3 - 32
         End If
         yaz()
     End Sub
@@ -240,11 +238,11 @@ Partial Public Class Form_dotmatris_8x16
         If uc64.RightToLeft = Windows.Forms.RightToLeft.No Then
             uc64.RightToLeft = Windows.Forms.RightToLeft.Yes
             uc64.BackgroundImage = My.Resources.dotaktif10
-            sutun3 = CInt(sutun3 + 64.0)
+            sutun3 = sutun3 + 64
         Else
             uc64.RightToLeft = Windows.Forms.RightToLeft.No
             uc64.BackgroundImage = My.Resources.dotpasif10
-            sutun3 = CInt(sutun3 - 64.0)
+            sutun3 = sutun3 - 64
         End If
         yaz()
     End Sub
@@ -252,11 +250,11 @@ Partial Public Class Form_dotmatris_8x16
         If uc128.RightToLeft = Windows.Forms.RightToLeft.No Then
             uc128.RightToLeft = Windows.Forms.RightToLeft.Yes
             uc128.BackgroundImage = My.Resources.dotaktif10
-            sutun3 = CInt(sutun3 + 128.0)
+            sutun3 = sutun3 + 128
         Else
             uc128.RightToLeft = Windows.Forms.RightToLeft.No
             uc128.BackgroundImage = My.Resources.dotpasif10
-            sutun3 = CInt(sutun3 - 128.0)
+            sutun3 = sutun3 - 128
         End If
         yaz()
     End Sub
@@ -269,11 +267,11 @@ Partial Public Class Form_dotmatris_8x16
             dort0.BackgroundImage = My.Resources.dotaktif10
             ' Example: with all eight dort dots on, sutun4 = 1 + 2 + 4 + 8 + 16 + 32 + 64 + 128 =
             ' 255, the largest value one column reaches.
-            sutun4 = CInt(sutun4 + 1.0)
+            sutun4 = sutun4 + 1
         Else
             dort0.RightToLeft = Windows.Forms.RightToLeft.No
             dort0.BackgroundImage = My.Resources.dotpasif10
-            sutun4 = CInt(sutun4 - 1.0)
+            sutun4 = sutun4 - 1
         End If
         yaz()
     End Sub
@@ -281,11 +279,11 @@ Partial Public Class Form_dotmatris_8x16
         If dort2.RightToLeft = Windows.Forms.RightToLeft.No Then
             dort2.RightToLeft = Windows.Forms.RightToLeft.Yes
             dort2.BackgroundImage = My.Resources.dotaktif10
-            sutun4 = CInt(sutun4 + 2.0)
+            sutun4 = sutun4 + 2
         Else
             dort2.RightToLeft = Windows.Forms.RightToLeft.No
             dort2.BackgroundImage = My.Resources.dotpasif10
-            sutun4 = CInt(sutun4 - 2.0)
+            sutun4 = sutun4 - 2
         End If
         yaz()
     End Sub
@@ -293,11 +291,11 @@ Partial Public Class Form_dotmatris_8x16
         If dort4.RightToLeft = Windows.Forms.RightToLeft.No Then
             dort4.RightToLeft = Windows.Forms.RightToLeft.Yes
             dort4.BackgroundImage = My.Resources.dotaktif10
-            sutun4 = CInt(sutun4 + 4.0)
+            sutun4 = sutun4 + 4
         Else
             dort4.RightToLeft = Windows.Forms.RightToLeft.No
             dort4.BackgroundImage = My.Resources.dotpasif10
-            sutun4 = CInt(sutun4 - 4.0)
+            sutun4 = sutun4 - 4
         End If
         yaz()
     End Sub
@@ -305,11 +303,11 @@ Partial Public Class Form_dotmatris_8x16
         If dort8.RightToLeft = Windows.Forms.RightToLeft.No Then
             dort8.RightToLeft = Windows.Forms.RightToLeft.Yes
             dort8.BackgroundImage = My.Resources.dotaktif10
-            sutun4 = CInt(sutun4 + 8.0)
+            sutun4 = sutun4 + 8
         Else
             dort8.RightToLeft = Windows.Forms.RightToLeft.No
             dort8.BackgroundImage = My.Resources.dotpasif10
-            sutun4 = CInt(sutun4 - 8.0)
+            sutun4 = sutun4 - 8
         End If
         yaz()
     End Sub
@@ -317,11 +315,11 @@ Partial Public Class Form_dotmatris_8x16
         If dort16.RightToLeft = Windows.Forms.RightToLeft.No Then
             dort16.RightToLeft = Windows.Forms.RightToLeft.Yes
             dort16.BackgroundImage = My.Resources.dotaktif10
-            sutun4 = CInt(sutun4 + 16.0)
+            sutun4 = sutun4 + 16
         Else
             dort16.RightToLeft = Windows.Forms.RightToLeft.No
             dort16.BackgroundImage = My.Resources.dotpasif10
-            sutun4 = CInt(sutun4 - 16.0)
+            sutun4 = sutun4 - 16
         End If
         yaz()
     End Sub
@@ -329,11 +327,11 @@ Partial Public Class Form_dotmatris_8x16
         If dort32.RightToLeft = Windows.Forms.RightToLeft.No Then
             dort32.RightToLeft = Windows.Forms.RightToLeft.Yes
             dort32.BackgroundImage = My.Resources.dotaktif10
-            sutun4 = CInt(sutun4 + 32.0)
+            sutun4 = sutun4 + 32
         Else
             dort32.RightToLeft = Windows.Forms.RightToLeft.No
             dort32.BackgroundImage = My.Resources.dotpasif10
-            sutun4 = CInt(sutun4 - 32.0)
+            sutun4 = sutun4 - 32
         End If
         yaz()
     End Sub
@@ -341,11 +339,11 @@ Partial Public Class Form_dotmatris_8x16
         If dort64.RightToLeft = Windows.Forms.RightToLeft.No Then
             dort64.RightToLeft = Windows.Forms.RightToLeft.Yes
             dort64.BackgroundImage = My.Resources.dotaktif10
-            sutun4 = CInt(sutun4 + 64.0)
+            sutun4 = sutun4 + 64
         Else
             dort64.RightToLeft = Windows.Forms.RightToLeft.No
             dort64.BackgroundImage = My.Resources.dotpasif10
-            sutun4 = CInt(sutun4 - 64.0)
+            sutun4 = sutun4 - 64
         End If
         yaz()
     End Sub
@@ -353,11 +351,11 @@ Partial Public Class Form_dotmatris_8x16
         If dort128.RightToLeft = Windows.Forms.RightToLeft.No Then
             dort128.RightToLeft = Windows.Forms.RightToLeft.Yes
             dort128.BackgroundImage = My.Resources.dotaktif10
-            sutun4 = CInt(sutun4 + 128.0)
+            sutun4 = sutun4 + 128
         Else
             dort128.RightToLeft = Windows.Forms.RightToLeft.No
             dort128.BackgroundImage = My.Resources.dotpasif10
-            sutun4 = CInt(sutun4 - 128.0)
+            sutun4 = sutun4 - 128
         End If
         yaz()
     End Sub
@@ -370,11 +368,11 @@ Partial Public Class Form_dotmatris_8x16
             bes0.BackgroundImage = My.Resources.dotaktif10
             ' Example: bes16 alone on gives sutun5 = 16. Adding bes0 gives 17, and removing bes16
             ' then leaves 1.
-            sutun5 = CInt(sutun5 + 1.0)
+            sutun5 = sutun5 + 1
         Else
             bes0.RightToLeft = Windows.Forms.RightToLeft.No
             bes0.BackgroundImage = My.Resources.dotpasif10
-            sutun5 = CInt(sutun5 - 1.0)
+            sutun5 = sutun5 - 1
         End If
         yaz()
     End Sub
@@ -382,11 +380,11 @@ Partial Public Class Form_dotmatris_8x16
         If bes2.RightToLeft = Windows.Forms.RightToLeft.No Then
             bes2.RightToLeft = Windows.Forms.RightToLeft.Yes
             bes2.BackgroundImage = My.Resources.dotaktif10
-            sutun5 = CInt(sutun5 + 2.0)
+            sutun5 = sutun5 + 2
         Else
             bes2.RightToLeft = Windows.Forms.RightToLeft.No
             bes2.BackgroundImage = My.Resources.dotpasif10
-            sutun5 = CInt(sutun5 - 2.0)
+            sutun5 = sutun5 - 2
         End If
         yaz()
     End Sub
@@ -394,11 +392,11 @@ Partial Public Class Form_dotmatris_8x16
         If bes4.RightToLeft = Windows.Forms.RightToLeft.No Then
             bes4.RightToLeft = Windows.Forms.RightToLeft.Yes
             bes4.BackgroundImage = My.Resources.dotaktif10
-            sutun5 = CInt(sutun5 + 4.0)
+            sutun5 = sutun5 + 4
         Else
             bes4.RightToLeft = Windows.Forms.RightToLeft.No
             bes4.BackgroundImage = My.Resources.dotpasif10
-            sutun5 = CInt(sutun5 - 4.0)
+            sutun5 = sutun5 - 4
         End If
         yaz()
     End Sub
@@ -406,11 +404,11 @@ Partial Public Class Form_dotmatris_8x16
         If bes8.RightToLeft = Windows.Forms.RightToLeft.No Then
             bes8.RightToLeft = Windows.Forms.RightToLeft.Yes
             bes8.BackgroundImage = My.Resources.dotaktif10
-            sutun5 = CInt(sutun5 + 8.0)
+            sutun5 = sutun5 + 8
         Else
             bes8.RightToLeft = Windows.Forms.RightToLeft.No
             bes8.BackgroundImage = My.Resources.dotpasif10
-            sutun5 = CInt(sutun5 - 8.0)
+            sutun5 = sutun5 - 8
         End If
         yaz()
     End Sub
@@ -418,11 +416,11 @@ Partial Public Class Form_dotmatris_8x16
         If bes16.RightToLeft = Windows.Forms.RightToLeft.No Then
             bes16.RightToLeft = Windows.Forms.RightToLeft.Yes
             bes16.BackgroundImage = My.Resources.dotaktif10
-            sutun5 = CInt(sutun5 + 16.0)
+            sutun5 = sutun5 + 16
         Else
             bes16.RightToLeft = Windows.Forms.RightToLeft.No
             bes16.BackgroundImage = My.Resources.dotpasif10
-            sutun5 = CInt(sutun5 - 16.0)
+            sutun5 = sutun5 - 16
         End If
         yaz()
     End Sub
@@ -430,11 +428,11 @@ Partial Public Class Form_dotmatris_8x16
         If bes32.RightToLeft = Windows.Forms.RightToLeft.No Then
             bes32.RightToLeft = Windows.Forms.RightToLeft.Yes
             bes32.BackgroundImage = My.Resources.dotaktif10
-            sutun5 = CInt(sutun5 + 32.0)
+            sutun5 = sutun5 + 32
         Else
             bes32.RightToLeft = Windows.Forms.RightToLeft.No
             bes32.BackgroundImage = My.Resources.dotpasif10
-            sutun5 = CInt(sutun5 - 32.0)
+            sutun5 = sutun5 - 32
         End If
         yaz()
     End Sub
@@ -442,11 +440,11 @@ Partial Public Class Form_dotmatris_8x16
         If bes64.RightToLeft = Windows.Forms.RightToLeft.No Then
             bes64.RightToLeft = Windows.Forms.RightToLeft.Yes
             bes64.BackgroundImage = My.Resources.dotaktif10
-            sutun5 = CInt(sutun5 + 64.0)
+            sutun5 = sutun5 + 64
         Else
             bes64.RightToLeft = Windows.Forms.RightToLeft.No
             bes64.BackgroundImage = My.Resources.dotpasif10
-            sutun5 = CInt(sutun5 - 64.0)
+            sutun5 = sutun5 - 64
         End If
         yaz()
     End Sub
@@ -454,11 +452,11 @@ Partial Public Class Form_dotmatris_8x16
         If bes128.RightToLeft = Windows.Forms.RightToLeft.No Then
             bes128.RightToLeft = Windows.Forms.RightToLeft.Yes
             bes128.BackgroundImage = My.Resources.dotaktif10
-            sutun5 = CInt(sutun5 + 128.0)
+            sutun5 = sutun5 + 128
         Else
             bes128.RightToLeft = Windows.Forms.RightToLeft.No
             bes128.BackgroundImage = My.Resources.dotpasif10
-            sutun5 = CInt(sutun5 - 128.0)
+            sutun5 = sutun5 - 128
         End If
         yaz()
     End Sub
@@ -470,11 +468,11 @@ Partial Public Class Form_dotmatris_8x16
             alti0.RightToLeft = Windows.Forms.RightToLeft.Yes
             alti0.BackgroundImage = My.Resources.dotaktif10
             ' Example: turning on alti0 and alti128 gives sutun6 = 1 + 128 = 129.
-            sutun6 = CInt(sutun6 + 1.0)
+            sutun6 = sutun6 + 1
         Else
             alti0.RightToLeft = Windows.Forms.RightToLeft.No
             alti0.BackgroundImage = My.Resources.dotpasif10
-            sutun6 = CInt(sutun6 - 1.0)
+            sutun6 = sutun6 - 1
         End If
         yaz()
     End Sub
@@ -482,11 +480,11 @@ Partial Public Class Form_dotmatris_8x16
         If alti2.RightToLeft = Windows.Forms.RightToLeft.No Then
             alti2.RightToLeft = Windows.Forms.RightToLeft.Yes
             alti2.BackgroundImage = My.Resources.dotaktif10
-            sutun6 = CInt(sutun6 + 2.0)
+            sutun6 = sutun6 + 2
         Else
             alti2.RightToLeft = Windows.Forms.RightToLeft.No
             alti2.BackgroundImage = My.Resources.dotpasif10
-            sutun6 = CInt(sutun6 - 2.0)
+            sutun6 = sutun6 - 2
         End If
         yaz()
     End Sub
@@ -494,11 +492,11 @@ Partial Public Class Form_dotmatris_8x16
         If alti4.RightToLeft = Windows.Forms.RightToLeft.No Then
             alti4.RightToLeft = Windows.Forms.RightToLeft.Yes
             alti4.BackgroundImage = My.Resources.dotaktif10
-            sutun6 = CInt(sutun6 + 4.0)
+            sutun6 = sutun6 + 4
         Else
             alti4.RightToLeft = Windows.Forms.RightToLeft.No
             alti4.BackgroundImage = My.Resources.dotpasif10
-            sutun6 = CInt(sutun6 - 4.0)
+            sutun6 = sutun6 - 4
         End If
         yaz()
     End Sub
@@ -506,11 +504,11 @@ Partial Public Class Form_dotmatris_8x16
         If alti8.RightToLeft = Windows.Forms.RightToLeft.No Then
             alti8.RightToLeft = Windows.Forms.RightToLeft.Yes
             alti8.BackgroundImage = My.Resources.dotaktif10
-            sutun6 = CInt(sutun6 + 8.0)
+            sutun6 = sutun6 + 8
         Else
             alti8.RightToLeft = Windows.Forms.RightToLeft.No
             alti8.BackgroundImage = My.Resources.dotpasif10
-            sutun6 = CInt(sutun6 - 8.0)
+            sutun6 = sutun6 - 8
         End If
         yaz()
     End Sub
@@ -518,11 +516,11 @@ Partial Public Class Form_dotmatris_8x16
         If alti16.RightToLeft = Windows.Forms.RightToLeft.No Then
             alti16.RightToLeft = Windows.Forms.RightToLeft.Yes
             alti16.BackgroundImage = My.Resources.dotaktif10
-            sutun6 = CInt(sutun6 + 16.0)
+            sutun6 = sutun6 + 16
         Else
             alti16.RightToLeft = Windows.Forms.RightToLeft.No
             alti16.BackgroundImage = My.Resources.dotpasif10
-            sutun6 = CInt(sutun6 - 16.0)
+            sutun6 = sutun6 - 16
         End If
         yaz()
     End Sub
@@ -530,11 +528,11 @@ Partial Public Class Form_dotmatris_8x16
         If alti32.RightToLeft = Windows.Forms.RightToLeft.No Then
             alti32.RightToLeft = Windows.Forms.RightToLeft.Yes
             alti32.BackgroundImage = My.Resources.dotaktif10
-            sutun6 = CInt(sutun6 + 32.0)
+            sutun6 = sutun6 + 32
         Else
             alti32.RightToLeft = Windows.Forms.RightToLeft.No
             alti32.BackgroundImage = My.Resources.dotpasif10
-            sutun6 = CInt(sutun6 - 32.0)
+            sutun6 = sutun6 - 32
         End If
         yaz()
     End Sub
@@ -542,11 +540,11 @@ Partial Public Class Form_dotmatris_8x16
         If alti64.RightToLeft = Windows.Forms.RightToLeft.No Then
             alti64.RightToLeft = Windows.Forms.RightToLeft.Yes
             alti64.BackgroundImage = My.Resources.dotaktif10
-            sutun6 = CInt(sutun6 + 64.0)
+            sutun6 = sutun6 + 64
         Else
             alti64.RightToLeft = Windows.Forms.RightToLeft.No
             alti64.BackgroundImage = My.Resources.dotpasif10
-            sutun6 = CInt(sutun6 - 64.0)
+            sutun6 = sutun6 - 64
         End If
         yaz()
     End Sub
@@ -557,13 +555,13 @@ Partial Public Class Form_dotmatris_8x16
         If alti128.RightToLeft = Windows.Forms.RightToLeft.No Then
             alti128.RightToLeft = Windows.Forms.RightToLeft.Yes
             alti128.BackgroundImage = My.Resources.dotaktif10
-            sutun6 = CInt(sutun6 + 128.0)
+            sutun6 = sutun6 + 128
         Else
             alti128.RightToLeft = Windows.Forms.RightToLeft.No
             alti128.BackgroundImage = My.Resources.dotpasif10
             ' Example: from a full column of 255, turning alti128 off leaves 255 - 128 = 127, the
             ' total of the seven lower weights.
-            sutun6 = CInt(sutun6 - 128.0)
+            sutun6 = sutun6 - 128
         End If
         yaz()
     End Sub

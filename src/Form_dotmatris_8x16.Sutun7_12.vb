@@ -16,16 +16,13 @@ Partial Public Class Form_dotmatris_8x16
             ' The picture only shows the state. The next click decides from RightToLeft, not from
             ' the image, so anything that changes one must change the other.
             yedi0.BackgroundImage = My.Resources.dotaktif10
-            ' The weight is a Double literal, so the sum is worked out as Double and CInt turns it
-            ' back into an integer. With whole-number weights and a whole-number column, nothing
-            ' is rounded.
-            sutun7 = CInt(sutun7 + 1.0)
+            sutun7 = sutun7 + 1
         Else
             yedi0.RightToLeft = System.Windows.Forms.RightToLeft.No
             yedi0.BackgroundImage = My.Resources.dotpasif10
             ' Subtracting the same weight that was added means two clicks return the column to its
             ' starting value. For example, 5 becomes 4 and then 5 again.
-            sutun7 = CInt(sutun7 - 1.0)
+            sutun7 = sutun7 - 1
         End If
         ' yaz is called after both branches, once the sum has changed, so it sees the new column
         ' value. Calling it before the If would show the state from before the click.
@@ -42,11 +39,11 @@ Partial Public Class Form_dotmatris_8x16
             yedi2.BackgroundImage = My.Resources.dotaktif10
             ' Lighting weights 1, 2 and 128 in this column gives 131. Clicking this dot again
             ' drops it back to 129.
-            sutun7 = CInt(sutun7 + 2.0)
+            sutun7 = sutun7 + 2
         Else
             yedi2.RightToLeft = System.Windows.Forms.RightToLeft.No
             yedi2.BackgroundImage = My.Resources.dotpasif10
-            sutun7 = CInt(sutun7 - 2.0)
+            sutun7 = sutun7 - 2
         End If
         yaz()
     End Sub
@@ -55,11 +52,11 @@ Partial Public Class Form_dotmatris_8x16
         If yedi4.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             yedi4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             yedi4.BackgroundImage = My.Resources.dotaktif10
-            sutun7 = CInt(sutun7 + 4.0)
+            sutun7 = sutun7 + 4
         Else
             yedi4.RightToLeft = System.Windows.Forms.RightToLeft.No
             yedi4.BackgroundImage = My.Resources.dotpasif10
-            sutun7 = CInt(sutun7 - 4.0)
+            sutun7 = sutun7 - 4
         End If
         yaz()
     End Sub
@@ -72,11 +69,11 @@ Partial Public Class Form_dotmatris_8x16
         If yedi8.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             yedi8.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             yedi8.BackgroundImage = My.Resources.dotaktif10
-            sutun7 = CInt(sutun7 + 8.0)
+            sutun7 = sutun7 + 8
         Else
             yedi8.RightToLeft = System.Windows.Forms.RightToLeft.No
             yedi8.BackgroundImage = My.Resources.dotpasif10
-            sutun7 = CInt(sutun7 - 8.0)
+            sutun7 = sutun7 - 8
         End If
         yaz()
     End Sub
@@ -92,11 +89,11 @@ Partial Public Class Form_dotmatris_8x16
             ' With weights 1, 4 and 16 lit, the column holds 21. Adding this dot when it is
             ' already counted would be impossible, because the flag sends the second click to the
             ' subtract branch.
-            sutun7 = CInt(sutun7 + 16.0)
+            sutun7 = sutun7 + 16
         Else
             yedi16.RightToLeft = System.Windows.Forms.RightToLeft.No
             yedi16.BackgroundImage = My.Resources.dotpasif10
-            sutun7 = CInt(sutun7 - 16.0)
+            sutun7 = sutun7 - 16
         End If
         yaz()
     End Sub
@@ -105,11 +102,11 @@ Partial Public Class Form_dotmatris_8x16
         If yedi32.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             yedi32.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             yedi32.BackgroundImage = My.Resources.dotaktif10
-            sutun7 = CInt(sutun7 + 32.0)
+            sutun7 = sutun7 + 32
         Else
             yedi32.RightToLeft = System.Windows.Forms.RightToLeft.No
             yedi32.BackgroundImage = My.Resources.dotpasif10
-            sutun7 = CInt(sutun7 - 32.0)
+            sutun7 = sutun7 - 32
         End If
         yaz()
     End Sub
@@ -118,11 +115,11 @@ Partial Public Class Form_dotmatris_8x16
         If yedi64.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             yedi64.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             yedi64.BackgroundImage = My.Resources.dotaktif10
-            sutun7 = CInt(sutun7 + 64.0)
+            sutun7 = sutun7 + 64
         Else
             yedi64.RightToLeft = System.Windows.Forms.RightToLeft.No
             yedi64.BackgroundImage = My.Resources.dotpasif10
-            sutun7 = CInt(sutun7 - 64.0)
+            sutun7 = sutun7 - 64
         End If
         yaz()
     End Sub
@@ -136,13 +133,13 @@ Partial Public Class Form_dotmatris_8x16
             yedi128.BackgroundImage = My.Resources.dotaktif10
             ' With all eight dots lit the column reaches 1+2+4+8+16+32+64+128 = 255. With none lit
             ' it is 0, so a consistent column always fits in one byte.
-            sutun7 = CInt(sutun7 + 128.0)
+            sutun7 = sutun7 + 128
         Else
             yedi128.RightToLeft = System.Windows.Forms.RightToLeft.No
             yedi128.BackgroundImage = My.Resources.dotpasif10
             ' After this subtraction, the column is below 128 exactly when this dot is off, as
             ' long as the flags and the sum were in step beforehand.
-            sutun7 = CInt(sutun7 - 128.0)
+            sutun7 = sutun7 - 128
         End If
         yaz()
     End Sub
@@ -156,13 +153,13 @@ Partial Public Class Form_dotmatris_8x16
             sekiz0.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             sekiz0.BackgroundImage = My.Resources.dotaktif10
             ' Turning on this dot alone takes sutun8 from 0 to 1.
-            sutun8 = CInt(sutun8 + 1.0)
+            sutun8 = sutun8 + 1
         Else
             sekiz0.RightToLeft = System.Windows.Forms.RightToLeft.No
             sekiz0.BackgroundImage = My.Resources.dotpasif10
             ' The sum goes below zero only if sutun8 already disagreed with its flags. A
             ' consistent column never goes negative here.
-            sutun8 = CInt(sutun8 - 1.0)
+            sutun8 = sutun8 - 1
         End If
         yaz()
     End Sub
@@ -171,11 +168,11 @@ Partial Public Class Form_dotmatris_8x16
         If sekiz2.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             sekiz2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             sekiz2.BackgroundImage = My.Resources.dotaktif10
-            sutun8 = CInt(sutun8 + 2.0)
+            sutun8 = sutun8 + 2
         Else
             sekiz2.RightToLeft = System.Windows.Forms.RightToLeft.No
             sekiz2.BackgroundImage = My.Resources.dotpasif10
-            sutun8 = CInt(sutun8 - 2.0)
+            sutun8 = sutun8 - 2
         End If
         yaz()
     End Sub
@@ -184,11 +181,11 @@ Partial Public Class Form_dotmatris_8x16
         If sekiz4.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             sekiz4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             sekiz4.BackgroundImage = My.Resources.dotaktif10
-            sutun8 = CInt(sutun8 + 4.0)
+            sutun8 = sutun8 + 4
         Else
             sekiz4.RightToLeft = System.Windows.Forms.RightToLeft.No
             sekiz4.BackgroundImage = My.Resources.dotpasif10
-            sutun8 = CInt(sutun8 - 4.0)
+            sutun8 = sutun8 - 4
         End If
         yaz()
     End Sub
@@ -197,11 +194,11 @@ Partial Public Class Form_dotmatris_8x16
         If sekiz8.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             sekiz8.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             sekiz8.BackgroundImage = My.Resources.dotaktif10
-            sutun8 = CInt(sutun8 + 8.0)
+            sutun8 = sutun8 + 8
         Else
             sekiz8.RightToLeft = System.Windows.Forms.RightToLeft.No
             sekiz8.BackgroundImage = My.Resources.dotpasif10
-            sutun8 = CInt(sutun8 - 8.0)
+            sutun8 = sutun8 - 8
         End If
         yaz()
     End Sub
@@ -213,11 +210,11 @@ Partial Public Class Form_dotmatris_8x16
         If sekiz16.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             sekiz16.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             sekiz16.BackgroundImage = My.Resources.dotaktif10
-            sutun8 = CInt(sutun8 + 16.0)
+            sutun8 = sutun8 + 16
         Else
             sekiz16.RightToLeft = System.Windows.Forms.RightToLeft.No
             sekiz16.BackgroundImage = My.Resources.dotpasif10
-            sutun8 = CInt(sutun8 - 16.0)
+            sutun8 = sutun8 - 16
         End If
         yaz()
     End Sub
@@ -226,11 +223,11 @@ Partial Public Class Form_dotmatris_8x16
         If sekiz32.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             sekiz32.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             sekiz32.BackgroundImage = My.Resources.dotaktif10
-            sutun8 = CInt(sutun8 + 32.0)
+            sutun8 = sutun8 + 32
         Else
             sekiz32.RightToLeft = System.Windows.Forms.RightToLeft.No
             sekiz32.BackgroundImage = My.Resources.dotpasif10
-            sutun8 = CInt(sutun8 - 32.0)
+            sutun8 = sutun8 - 32
         End If
         yaz()
     End Sub
@@ -239,11 +236,11 @@ Partial Public Class Form_dotmatris_8x16
         If sekiz64.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             sekiz64.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             sekiz64.BackgroundImage = My.Resources.dotaktif10
-            sutun8 = CInt(sutun8 + 64.0)
+            sutun8 = sutun8 + 64
         Else
             sekiz64.RightToLeft = System.Windows.Forms.RightToLeft.No
             sekiz64.BackgroundImage = My.Resources.dotpasif10
-            sutun8 = CInt(sutun8 - 64.0)
+            sutun8 = sutun8 - 64
         End If
         yaz()
     End Sub
@@ -255,11 +252,11 @@ Partial Public Class Form_dotmatris_8x16
         If sekiz128.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             sekiz128.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             sekiz128.BackgroundImage = My.Resources.dotaktif10
-            sutun8 = CInt(sutun8 + 128.0)
+            sutun8 = sutun8 + 128
         Else
             sekiz128.RightToLeft = System.Windows.Forms.RightToLeft.No
             sekiz128.BackgroundImage = My.Resources.dotpasif10
-            sutun8 = CInt(sutun8 - 128.0)
+            sutun8 = sutun8 - 128
         End If
         yaz()
     End Sub
@@ -272,11 +269,11 @@ Partial Public Class Form_dotmatris_8x16
             dokuz0.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             dokuz0.BackgroundImage = My.Resources.dotaktif10
             ' Lighting this dot and the one weighted 2 gives sutun9 = 3.
-            sutun9 = CInt(sutun9 + 1.0)
+            sutun9 = sutun9 + 1
         Else
             dokuz0.RightToLeft = System.Windows.Forms.RightToLeft.No
             dokuz0.BackgroundImage = My.Resources.dotpasif10
-            sutun9 = CInt(sutun9 - 1.0)
+            sutun9 = sutun9 - 1
         End If
         yaz()
     End Sub
@@ -285,11 +282,11 @@ Partial Public Class Form_dotmatris_8x16
         If dokuz2.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             dokuz2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             dokuz2.BackgroundImage = My.Resources.dotaktif10
-            sutun9 = CInt(sutun9 + 2.0)
+            sutun9 = sutun9 + 2
         Else
             dokuz2.RightToLeft = System.Windows.Forms.RightToLeft.No
             dokuz2.BackgroundImage = My.Resources.dotpasif10
-            sutun9 = CInt(sutun9 - 2.0)
+            sutun9 = sutun9 - 2
         End If
         yaz()
     End Sub
@@ -298,11 +295,11 @@ Partial Public Class Form_dotmatris_8x16
         If dokuz4.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             dokuz4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             dokuz4.BackgroundImage = My.Resources.dotaktif10
-            sutun9 = CInt(sutun9 + 4.0)
+            sutun9 = sutun9 + 4
         Else
             dokuz4.RightToLeft = System.Windows.Forms.RightToLeft.No
             dokuz4.BackgroundImage = My.Resources.dotpasif10
-            sutun9 = CInt(sutun9 - 4.0)
+            sutun9 = sutun9 - 4
         End If
         yaz()
     End Sub
@@ -314,11 +311,11 @@ Partial Public Class Form_dotmatris_8x16
         If dokuz8.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             dokuz8.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             dokuz8.BackgroundImage = My.Resources.dotaktif10
-            sutun9 = CInt(sutun9 + 8.0)
+            sutun9 = sutun9 + 8
         Else
             dokuz8.RightToLeft = System.Windows.Forms.RightToLeft.No
             dokuz8.BackgroundImage = My.Resources.dotpasif10
-            sutun9 = CInt(sutun9 - 8.0)
+            sutun9 = sutun9 - 8
         End If
         yaz()
     End Sub
@@ -327,11 +324,11 @@ Partial Public Class Form_dotmatris_8x16
         If dokuz16.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             dokuz16.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             dokuz16.BackgroundImage = My.Resources.dotaktif10
-            sutun9 = CInt(sutun9 + 16.0)
+            sutun9 = sutun9 + 16
         Else
             dokuz16.RightToLeft = System.Windows.Forms.RightToLeft.No
             dokuz16.BackgroundImage = My.Resources.dotpasif10
-            sutun9 = CInt(sutun9 - 16.0)
+            sutun9 = sutun9 - 16
         End If
         yaz()
     End Sub
@@ -340,11 +337,11 @@ Partial Public Class Form_dotmatris_8x16
         If dokuz32.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             dokuz32.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             dokuz32.BackgroundImage = My.Resources.dotaktif10
-            sutun9 = CInt(sutun9 + 32.0)
+            sutun9 = sutun9 + 32
         Else
             dokuz32.RightToLeft = System.Windows.Forms.RightToLeft.No
             dokuz32.BackgroundImage = My.Resources.dotpasif10
-            sutun9 = CInt(sutun9 - 32.0)
+            sutun9 = sutun9 - 32
         End If
         yaz()
     End Sub
@@ -353,11 +350,11 @@ Partial Public Class Form_dotmatris_8x16
         If dokuz64.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             dokuz64.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             dokuz64.BackgroundImage = My.Resources.dotaktif10
-            sutun9 = CInt(sutun9 + 64.0)
+            sutun9 = sutun9 + 64
         Else
             dokuz64.RightToLeft = System.Windows.Forms.RightToLeft.No
             dokuz64.BackgroundImage = My.Resources.dotpasif10
-            sutun9 = CInt(sutun9 - 64.0)
+            sutun9 = sutun9 - 64
         End If
         yaz()
     End Sub
@@ -369,11 +366,11 @@ Partial Public Class Form_dotmatris_8x16
         If dokuz128.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             dokuz128.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             dokuz128.BackgroundImage = My.Resources.dotaktif10
-            sutun9 = CInt(sutun9 + 128.0)
+            sutun9 = sutun9 + 128
         Else
             dokuz128.RightToLeft = System.Windows.Forms.RightToLeft.No
             dokuz128.BackgroundImage = My.Resources.dotpasif10
-            sutun9 = CInt(sutun9 - 128.0)
+            sutun9 = sutun9 - 128
         End If
         yaz()
     End Sub
@@ -386,11 +383,11 @@ Partial Public Class Form_dotmatris_8x16
         If on0.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             on0.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             on0.BackgroundImage = My.Resources.dotaktif10
-            sutun10 = CInt(sutun10 + 1.0)
+            sutun10 = sutun10 + 1
         Else
             on0.RightToLeft = System.Windows.Forms.RightToLeft.No
             on0.BackgroundImage = My.Resources.dotpasif10
-            sutun10 = CInt(sutun10 - 1.0)
+            sutun10 = sutun10 - 1
         End If
         yaz()
     End Sub
@@ -399,11 +396,11 @@ Partial Public Class Form_dotmatris_8x16
         If on2.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             on2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             on2.BackgroundImage = My.Resources.dotaktif10
-            sutun10 = CInt(sutun10 + 2.0)
+            sutun10 = sutun10 + 2
         Else
             on2.RightToLeft = System.Windows.Forms.RightToLeft.No
             on2.BackgroundImage = My.Resources.dotpasif10
-            sutun10 = CInt(sutun10 - 2.0)
+            sutun10 = sutun10 - 2
         End If
         yaz()
     End Sub
@@ -412,11 +409,11 @@ Partial Public Class Form_dotmatris_8x16
         If on4.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             on4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             on4.BackgroundImage = My.Resources.dotaktif10
-            sutun10 = CInt(sutun10 + 4.0)
+            sutun10 = sutun10 + 4
         Else
             on4.RightToLeft = System.Windows.Forms.RightToLeft.No
             on4.BackgroundImage = My.Resources.dotpasif10
-            sutun10 = CInt(sutun10 - 4.0)
+            sutun10 = sutun10 - 4
         End If
         yaz()
     End Sub
@@ -426,11 +423,11 @@ Partial Public Class Form_dotmatris_8x16
             on8.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             on8.BackgroundImage = My.Resources.dotaktif10
             ' Lighting 4, 8 and 32 gives sutun10 = 44.
-            sutun10 = CInt(sutun10 + 8.0)
+            sutun10 = sutun10 + 8
         Else
             on8.RightToLeft = System.Windows.Forms.RightToLeft.No
             on8.BackgroundImage = My.Resources.dotpasif10
-            sutun10 = CInt(sutun10 - 8.0)
+            sutun10 = sutun10 - 8
         End If
         yaz()
     End Sub
@@ -439,11 +436,11 @@ Partial Public Class Form_dotmatris_8x16
         If on16.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             on16.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             on16.BackgroundImage = My.Resources.dotaktif10
-            sutun10 = CInt(sutun10 + 16.0)
+            sutun10 = sutun10 + 16
         Else
             on16.RightToLeft = System.Windows.Forms.RightToLeft.No
             on16.BackgroundImage = My.Resources.dotpasif10
-            sutun10 = CInt(sutun10 - 16.0)
+            sutun10 = sutun10 - 16
         End If
         yaz()
     End Sub
@@ -452,11 +449,11 @@ Partial Public Class Form_dotmatris_8x16
         If on32.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             on32.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             on32.BackgroundImage = My.Resources.dotaktif10
-            sutun10 = CInt(sutun10 + 32.0)
+            sutun10 = sutun10 + 32
         Else
             on32.RightToLeft = System.Windows.Forms.RightToLeft.No
             on32.BackgroundImage = My.Resources.dotpasif10
-            sutun10 = CInt(sutun10 - 32.0)
+            sutun10 = sutun10 - 32
         End If
         yaz()
     End Sub
@@ -465,11 +462,11 @@ Partial Public Class Form_dotmatris_8x16
         If on64.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             on64.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             on64.BackgroundImage = My.Resources.dotaktif10
-            sutun10 = CInt(sutun10 + 64.0)
+            sutun10 = sutun10 + 64
         Else
             on64.RightToLeft = System.Windows.Forms.RightToLeft.No
             on64.BackgroundImage = My.Resources.dotpasif10
-            sutun10 = CInt(sutun10 - 64.0)
+            sutun10 = sutun10 - 64
         End If
         yaz()
     End Sub
@@ -481,11 +478,11 @@ Partial Public Class Form_dotmatris_8x16
         If on128.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             on128.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             on128.BackgroundImage = My.Resources.dotaktif10
-            sutun10 = CInt(sutun10 + 128.0)
+            sutun10 = sutun10 + 128
         Else
             on128.RightToLeft = System.Windows.Forms.RightToLeft.No
             on128.BackgroundImage = My.Resources.dotpasif10
-            sutun10 = CInt(sutun10 - 128.0)
+            sutun10 = sutun10 - 128
         End If
         yaz()
     End Sub
@@ -498,11 +495,11 @@ Partial Public Class Form_dotmatris_8x16
         If onbir0.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             onbir0.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             onbir0.BackgroundImage = My.Resources.dotaktif10
-            sutun11 = CInt(sutun11 + 1.0)
+            sutun11 = sutun11 + 1
         Else
             onbir0.RightToLeft = System.Windows.Forms.RightToLeft.No
             onbir0.BackgroundImage = My.Resources.dotpasif10
-            sutun11 = CInt(sutun11 - 1.0)
+            sutun11 = sutun11 - 1
         End If
         yaz()
     End Sub
@@ -511,11 +508,11 @@ Partial Public Class Form_dotmatris_8x16
         If onbir2.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             onbir2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             onbir2.BackgroundImage = My.Resources.dotaktif10
-            sutun11 = CInt(sutun11 + 2.0)
+            sutun11 = sutun11 + 2
         Else
             onbir2.RightToLeft = System.Windows.Forms.RightToLeft.No
             onbir2.BackgroundImage = My.Resources.dotpasif10
-            sutun11 = CInt(sutun11 - 2.0)
+            sutun11 = sutun11 - 2
         End If
         yaz()
     End Sub
@@ -524,11 +521,11 @@ Partial Public Class Form_dotmatris_8x16
         If onbir4.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             onbir4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             onbir4.BackgroundImage = My.Resources.dotaktif10
-            sutun11 = CInt(sutun11 + 4.0)
+            sutun11 = sutun11 + 4
         Else
             onbir4.RightToLeft = System.Windows.Forms.RightToLeft.No
             onbir4.BackgroundImage = My.Resources.dotpasif10
-            sutun11 = CInt(sutun11 - 4.0)
+            sutun11 = sutun11 - 4
         End If
         yaz()
     End Sub
@@ -538,11 +535,11 @@ Partial Public Class Form_dotmatris_8x16
             onbir8.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             onbir8.BackgroundImage = My.Resources.dotaktif10
             ' With weights 1, 8 and 64 lit, sutun11 holds 73.
-            sutun11 = CInt(sutun11 + 8.0)
+            sutun11 = sutun11 + 8
         Else
             onbir8.RightToLeft = System.Windows.Forms.RightToLeft.No
             onbir8.BackgroundImage = My.Resources.dotpasif10
-            sutun11 = CInt(sutun11 - 8.0)
+            sutun11 = sutun11 - 8
         End If
         yaz()
     End Sub
@@ -551,11 +548,11 @@ Partial Public Class Form_dotmatris_8x16
         If onbir16.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             onbir16.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             onbir16.BackgroundImage = My.Resources.dotaktif10
-            sutun11 = CInt(sutun11 + 16.0)
+            sutun11 = sutun11 + 16
         Else
             onbir16.RightToLeft = System.Windows.Forms.RightToLeft.No
             onbir16.BackgroundImage = My.Resources.dotpasif10
-            sutun11 = CInt(sutun11 - 16.0)
+            sutun11 = sutun11 - 16
         End If
         yaz()
     End Sub
@@ -564,11 +561,11 @@ Partial Public Class Form_dotmatris_8x16
         If onbir32.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             onbir32.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             onbir32.BackgroundImage = My.Resources.dotaktif10
-            sutun11 = CInt(sutun11 + 32.0)
+            sutun11 = sutun11 + 32
         Else
             onbir32.RightToLeft = System.Windows.Forms.RightToLeft.No
             onbir32.BackgroundImage = My.Resources.dotpasif10
-            sutun11 = CInt(sutun11 - 32.0)
+            sutun11 = sutun11 - 32
         End If
         yaz()
     End Sub
@@ -577,11 +574,11 @@ Partial Public Class Form_dotmatris_8x16
         If onbir64.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             onbir64.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             onbir64.BackgroundImage = My.Resources.dotaktif10
-            sutun11 = CInt(sutun11 + 64.0)
+            sutun11 = sutun11 + 64
         Else
             onbir64.RightToLeft = System.Windows.Forms.RightToLeft.No
             onbir64.BackgroundImage = My.Resources.dotpasif10
-            sutun11 = CInt(sutun11 - 64.0)
+            sutun11 = sutun11 - 64
         End If
         yaz()
     End Sub
@@ -593,11 +590,11 @@ Partial Public Class Form_dotmatris_8x16
         If onbir128.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             onbir128.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             onbir128.BackgroundImage = My.Resources.dotaktif10
-            sutun11 = CInt(sutun11 + 128.0)
+            sutun11 = sutun11 + 128
         Else
             onbir128.RightToLeft = System.Windows.Forms.RightToLeft.No
             onbir128.BackgroundImage = My.Resources.dotpasif10
-            sutun11 = CInt(sutun11 - 128.0)
+            sutun11 = sutun11 - 128
         End If
         yaz()
     End Sub
@@ -610,11 +607,11 @@ Partial Public Class Form_dotmatris_8x16
         If oniki0.RightToLeft = System.Windows.Forms.RightToLeft.No Then
             oniki0.RightToLeft = System.Windows.Forms.RightToLeft.Yes
             oniki0.BackgroundImage = My.Resources.dotaktif10
-            sutun12 = CInt(sutun12 + 1.0)
+            sutun12 = sutun12 + 1
         Else
             oniki0.RightToLeft = System.Windows.Forms.RightToLeft.No
             oniki0.BackgroundImage = My.Resources.dotpasif10
-            sutun12 = CInt(sutun12 - 1.0)
+            sutun12 = sutun12 - 1
         End If
         yaz()
     End Sub

@@ -2,21 +2,16 @@ Module Module_binary_sifirlari
 
     Sub binary_sifirekle()
 
-        Dim sifir As String
-        sifir = "0"
-
         Dim Str_index As Integer
-        Dim baslangic As Integer
         Dim son As Integer
-        baslangic = 0
         ' The count is fixed before the loop, so MaxLength minus TextLength zeros are added. For
         ' example, MaxLength 8 and "101" give son = 4, five passes, and "00000101". Full or longer
         ' text gives son = -1 and no zeros.
         son = Form_bodh_ceviri.TextBox_binary.MaxLength - Form_bodh_ceviri.TextBox_binary.TextLength - 1
 
-        For Str_index = baslangic To son
+        For Str_index = 0 To son
 
-            Form_bodh_ceviri.TextBox_binary.Text = sifir + Form_bodh_ceviri.TextBox_binary.Text
+            Form_bodh_ceviri.TextBox_binary.Text = "0" + Form_bodh_ceviri.TextBox_binary.Text
 
         Next
 

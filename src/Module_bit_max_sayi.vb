@@ -6,8 +6,6 @@ Module Module_bit_max_sayi
     ''' </summary>
     Sub oct_max_sayisi()
 
-        Dim ua As Integer
-
         If (Form_bodh_ceviri.RadioButton_4bit.Checked = True) Then
 
             If (Convert.ToInt32(Form_bodh_ceviri.TextBox_octal.Text)) > 17 Then
@@ -52,12 +50,7 @@ Module Module_bit_max_sayi
                 MsgBox("32 Bit 'te Maximum Octal değeri: 37777777777")
                 Form_bodh_ceviri.oct_max_hata = 1
 
-            Else
-
-
             End If
-
-        Else
 
         End If
 
@@ -67,8 +60,6 @@ Module Module_bit_max_sayi
     ''' Text too large for Int32 throws OverflowException in the 4-, 8- and 16-bit checks.
     ''' </summary>
     Sub dec_max_sayisi()
-
-        Dim ua As Integer
 
         If (Form_bodh_ceviri.RadioButton_4bit.Checked = True) Then
 
@@ -114,12 +105,7 @@ Module Module_bit_max_sayi
                 MsgBox("32 Bit 'te Maximum Decimal değeri: 4294967295")
                 Form_bodh_ceviri.dec_max_hata = 1
 
-            Else
-
-
             End If
-
-        Else
 
         End If
 
