@@ -50,8 +50,9 @@ Public Class Form1
         Else
             dugme.BackColor = Color.FromArgb(140, 189, 90)
             satirlar(satir) = satirlar(satir) - agirlik
-            Dim backBrush As SolidBrush = New SolidBrush(Color.FromArgb(140, 189, 90))
-            Module_onizleme.m_BufferGraphics.FillRectangle(backBrush, 5 + 3 * sutun, 5 + 3 * satir, 3, 3)
+            Using backBrush As New SolidBrush(Color.FromArgb(140, 189, 90))
+                Module_onizleme.m_BufferGraphics.FillRectangle(backBrush, 5 + 3 * sutun, 5 + 3 * satir, 3, 3)
+            End Using
         End If
         DrawPicture(PictureBox2.CreateGraphics)
         kodlariyaz()
